@@ -1,0 +1,6 @@
+Partial Class dsFactura
+    Partial Class dtFacturaDataTable
+
+    End Class
+
+End Class
