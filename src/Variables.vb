@@ -68,6 +68,7 @@ Module Variables
     Public CatalogoCuenta As String = ""
     Public CatalogoTipoDeCuenta As Integer = 0
     Public Pantalla_Poliza As Boolean = False
+    Public Pantalla_Cargada As String = ""
 
     Public CatalogoCliente As String = ""
     Public CatalogoClienteRFC As String = ""
@@ -109,6 +110,8 @@ Module Variables
     Public Nombreempresa_Desglosecolecta As String = ""
     Public Monto_Desglosecolecta As Decimal = 0
 
+    Public dtestaciones, dtestaciones2, dtestaciones3, dtestaciones4, dtestaciones5, dtestaciones6 As DataTable
+    Public dtestaciones_colectas, dtestaciones_creditos_facturacion As DataTable
     Public dtImpresionTraslado As New DataTable
 
     Public existe_fin_turno As Integer = 0

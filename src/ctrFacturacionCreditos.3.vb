@@ -95,7 +95,7 @@ Partial Public Class ctrFacturacionCreditos
         Dim dr As DataRow
         ' Rows are appended without clearing the table, so the caller clears it to avoid
         ' duplicates. TOTAL is stored as currency text, not as a number.
-        For Each qrySIO_Sel_MovtosDet As wsCreditos.clsqrySIO_Sel_MovtosDet In qrySIO_Sel_MovtosDet
+        For Each qrySIO_Sel_MovtosDet As wsCreditos.clsqrySIO_Sel_MovtosDet In Variables.qrySIO_Sel_MovtosDet
             dr = DTqrySIO_Sel_MovtosDet.NewRow()
             dr.Item("CTE") = qrySIO_Sel_MovtosDet.lngcliente
             dr.Item("NOMBRE CLIENTE") = qrySIO_Sel_MovtosDet.Nomcliente
@@ -122,7 +122,7 @@ Partial Public Class ctrFacturacionCreditos
         qrySIO_Sel_MovtosDet = wsCre.qrySIO_Sel_MovtosDet_Tradicional(cboEstacion.SelectedValue, CInt(txtTradicionalIDCliente.Text), dtTradicionalFechaCorte.Value, fin_de_mes, tipo)
 
         Dim dr As DataRow
-        For Each qrySIO_Sel_MovtosDet As wsCreditos.clsqrySIO_Sel_MovtosDet In qrySIO_Sel_MovtosDet
+        For Each qrySIO_Sel_MovtosDet As wsCreditos.clsqrySIO_Sel_MovtosDet In Variables.qrySIO_Sel_MovtosDet
             dr = DTqrySIO_Sel_MovtosDet.NewRow()
             dr.Item("CTE") = qrySIO_Sel_MovtosDet.lngcliente
             dr.Item("NOMBRE CLIENTE") = qrySIO_Sel_MovtosDet.Nomcliente
@@ -146,7 +146,7 @@ Partial Public Class ctrFacturacionCreditos
         lblTotalMarino.Text = "0"
         qrySIO_Marino_Sel_MovtosDet = wsCre.qrySIO_Marino_Sel_MovtosDetporCte(30, cboEstacion.SelectedValue, CInt(txtIDCliente_Marino.Text))
         Dim dr As DataRow
-        For Each qrySIO_Marino_Sel_MovtosDet As wsCreditos.clsqrySIO_Marino_Sel_MovtosDet In qrySIO_Marino_Sel_MovtosDet
+        For Each qrySIO_Marino_Sel_MovtosDet As wsCreditos.clsqrySIO_Marino_Sel_MovtosDet In Variables.qrySIO_Marino_Sel_MovtosDet
             dr = DTqrySIO_Marino_Sel_MovtosDet.NewRow()
             dr.Item("CTE") = qrySIO_Marino_Sel_MovtosDet.lngcliente
             dr.Item("NOMBRE CLIENTE") = qrySIO_Marino_Sel_MovtosDet.Nomcliente
@@ -222,7 +222,7 @@ Partial Public Class ctrFacturacionCreditos
 
         Dim dr As DataRow
         ' Inside the loop, VentaVales names the current item, not the list field of the same name.
-        For Each VentaVales As wsCreditos.Depositos In VentaVales
+        For Each VentaVales As wsCreditos.Depositos In Variables.VentaVales
             dr = DTqrySIO_FacturasVales.NewRow()
             dr.Item("FECHA") = VentaVales.Fecha
             dr.Item("LETRAFOLIO") = VentaVales.LetraFolio
@@ -253,7 +253,7 @@ Partial Public Class ctrFacturacionCreditos
 
         clsqrySIO_Sel_MovtosDetporCte = wsCre.qrySIO_Sel_MovtosDetporCte(cboEstacion.SelectedValue, datCorte.Value, CInt(tipo), lngcliente, intarea, intdepto)
         Dim dr As DataRow
-        For Each clsqrySIO_Sel_MovtosDetporCte As wsCreditos.clsqrySIO_Sel_MovtosDetporCte In clsqrySIO_Sel_MovtosDetporCte
+        For Each clsqrySIO_Sel_MovtosDetporCte As wsCreditos.clsqrySIO_Sel_MovtosDetporCte In Variables.clsqrySIO_Sel_MovtosDetporCte
             dr = DTqrySIO8_Sel_MovtosDetporCte.NewRow()
             dr.Item("FECHA") = clsqrySIO_Sel_MovtosDetporCte.datfecha.ToShortDateString
             dr.Item("CANTIDAD") = FormatNumber(clsqrySIO_Sel_MovtosDetporCte.dblCantidad, 2)
@@ -273,7 +273,7 @@ Partial Public Class ctrFacturacionCreditos
 
         clsqrySIO_Sel_MovtosDetporCte = wsCre.qrySIO_Sel_MovtosDetporCte_Tradicional(cboEstacion.SelectedValue, lngcliente, intarea, intdepto, FECHA, tipo)
         Dim dr As DataRow
-        For Each clsqrySIO_Sel_MovtosDetporCte As wsCreditos.clsqrySIO_Sel_MovtosDetporCte In clsqrySIO_Sel_MovtosDetporCte
+        For Each clsqrySIO_Sel_MovtosDetporCte As wsCreditos.clsqrySIO_Sel_MovtosDetporCte In Variables.clsqrySIO_Sel_MovtosDetporCte
             dr = DTqrySIO8_Sel_MovtosDetporCte.NewRow()
             dr.Item("FECHA") = clsqrySIO_Sel_MovtosDetporCte.datfecha.ToShortDateString
             dr.Item("CANTIDAD") = FormatNumber(clsqrySIO_Sel_MovtosDetporCte.dblCantidad, 2)
@@ -370,7 +370,7 @@ Partial Public Class ctrFacturacionCreditos
             producto = wsCre.Consulta_ProductosPrecios(cboEstacion.SelectedValue, Now.ToShortDateString, CInt(txtOtrosProducto.Text))
             ' When the service returns several rows, each one overwrites the boxes, so the last
             ' row wins. Encontrado stays 0 only when no rows come back.
-            For Each producto As wsCreditos.clsProductosNotas In producto
+            For Each producto As wsCreditos.clsProductosNotas In Variables.producto
                 Encontrado = 1
                 CatalogoProducto = producto.intProducto
                 txtOtrosPrecio.Text = FormatNumber(producto.dblPrecio, 3)
@@ -409,5 +409,29 @@ Partial Public Class ctrFacturacionCreditos
         End If
     End Sub
 
+    ' Not yet joined: processing and invoicing of the FILIALES, TRADICIONAL, OTROS, MARINO and
+    ' VALES A CREDITO tabs.
+    Private Sub procesar_filial()
+    End Sub
 
+    Private Sub procesar_tradicional()
+    End Sub
+
+    Private Sub procesar_otros()
+    End Sub
+
+    Private Sub procesar_marino()
+    End Sub
+
+    Private Sub guardar_filial()
+    End Sub
+
+    Private Sub guardar_tradicional()
+    End Sub
+
+    Private Sub guardar_otros()
+    End Sub
+
+    Private Sub guardar_valesacredito()
+    End Sub
 End Class

@@ -140,9 +140,8 @@ Partial Public Class ctrFacturacionCreditos
     Public Sub llenar_Sucursales(ByVal txt As TextBox, ByVal cbo As ComboBox)
         Dim dt As New DataTable
 
-        ' The parent form must be frmFacturasE, or the cast throws; txt must hold an integer
-        ' customer number.
-        dt = CType(Me.ParentForm, DalmeVel.frmFacturasE).ConvertToDataTable(Variables.wsCre.Consulta_SucursalesClientes(cboEstacion.SelectedValue, CInt(txt.Text)))
+        ' txt must hold an integer customer number.
+        dt = Variables.ConvertToDataTable(Variables.wsCre.Consulta_SucursalesClientes(cboEstacion.SelectedValue, CInt(txt.Text)))
 
         ' A customer with no branches gets an empty, disabled combo.
         If dt.Rows.Count > 0 Then

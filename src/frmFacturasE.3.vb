@@ -71,12 +71,12 @@ Partial Public Class frmFacturasE
         End Try
 
         Dim Version() As String = ws.ObtieneVersionMinima.Split(".")
-        ' Label1.Text is expected to read "Version X.Y.Z". Both this value and the service's
-        ' minimum must have at least three dot-separated parts, or the indexing below throws.
-        Dim VersionCompilacion_() As String = version_compilacion.Replace("Version ", "").Split(".")
+        ' Label1.Text reads "Versión X.Y.Z". Both this value and the service's minimum must have
+        ' at least three dot-separated parts, or the indexing below throws.
+        Dim VersionCompilacion_() As String = version_compilacion.Replace("Versión ", "").Split(".")
 
         ' Parts are compared in order: major, then minor, then patch. A higher major or minor
-        ' approves without looking further. For example, label "Version 2.3.5" against minimum
+        ' approves without looking further. For example, label "Versión 2.3.5" against minimum
         ' "2.3.4" is approved, and "2.2.9" against "2.3.0" is rejected.
         Dim VersionAprovada As Boolean = False
 

@@ -565,4 +565,43 @@ Partial Public Class frmFacturasE
 
         End Try
     End Sub
+
+    ''' <summary>
+    ''' The stations this user may see, as ID / NOMBRE for the station combos.
+    ''' </summary>
+    Function Estaciones() As DataTable
+        Dim dtbEstaciones As New DataTable
+        dtbEstaciones.Columns.Add("ID")
+        dtbEstaciones.Columns.Add("NOMBRE")
+        For Each estacion As wsFactura.Estacion In ws.ListaEstaciones_Desktop(usuario_session)
+            Dim row As DataRow = dtbEstaciones.NewRow()
+            row.Item("ID") = estacion.NoEstacion
+            row.Item("NOMBRE") = estacion.NombreEstacion
+            dtbEstaciones.Rows.Add(row)
+        Next
+        Return dtbEstaciones
+    End Function
+
+    Private Sub EstadoInicioEnvios()
+        QuitarBotones()
+        AgregarBoton("Procesar")
+        AgregarBoton("Limpiar")
+        AgregarBoton("Enviar")
+        AgregarBoton("Extractor")
+        TabControl1.SelectedIndex = 0
+        dgListaFacturaCreditos.DataSource = Nothing
+        dgListaFacturaCreditos.Columns.Clear()
+        dtFecha_inicial.Value = Today
+        dtFecha_final.Value = Today
+        txtFolio_inicial.Clear()
+        txtFolio_final.Clear()
+        txtSerie.Clear()
+        txtEnviosRFC.Clear()
+        txtCC.Clear()
+        btnSeleccionaTodos.Enabled = False
+        btnPrintAll.Enabled = False
+        btnSeleccionaTodos.Text = "Seleccionar Todos"
+        hay_seleccionados = 0
+        seleccionados = False
+    End Sub
 End Class

@@ -150,4 +150,29 @@ Partial Public Class frmFacturasE
         ClienteUnico
     End Enum
 
+    ' Not yet joined: the Envios check and the Castores Manual page.
+    Private Function ValidaDatosInicio() As Boolean
+        Return False
+    End Function
+
+    Private Sub EstadoInicio1()
+        QuitarBotones()
+        TabControl1.SelectedIndex = 1
+    End Sub
+
+    Private Sub EstadoNuevo1()
+    End Sub
+
+    Private Sub ObtenerTransaccionesM()
+    End Sub
+
+    Private Sub Limpiar1()
+    End Sub
+
+    Private Function Guardar() As Boolean
+        Return False
+    End Function
+
+    Private Sub ImprimirDirecto()
+    End Sub
 End Class
