@@ -526,6 +526,7 @@ Partial Public Class frmFacturasE
         AgregarBoton("Eliminar")
         AgregarBoton("Calendario")
         AgregarBoton("Transacciones")
+        AgregarBoton("Venta $")
         ' This comparison ignores case.
         If UCase(Usuario) = UCase("SDusuarioA") Or UCase(Usuario) = UCase("usuarioB") Then
             AgregarBoton("A30")
@@ -537,6 +538,7 @@ Partial Public Class frmFacturasE
     Private Sub EstadoInicioNotas()
         QuitarBotones()
         AgregarBoton("Procesar")
+        AgregarBoton("Buscar Cliente")
         TabControl1.SelectedIndex = 4
         CtrCapturaNotas1.EstadoInicio4()
     End Sub

@@ -506,7 +506,7 @@ Partial Public Class frmFacturasE
             If CStr(.Rows(e.RowIndex).Cells("colIVA_Rentas").Value) = "" Then
 
                 If CStr(.Rows(e.RowIndex).Cells("colFecha_Rentas").Value) = "" Then
-                    .Rows(e.RowIndex).Cells("colFecha_Rentas").Value = Format(Now, "yyyy-MM-dd hh:mm:ss")
+                    .Rows(e.RowIndex).Cells("colFecha_Rentas").Value = Format(Now, "yyyy-MM-dd HH:mm:ss")
                 End If
 
                 .Rows(e.RowIndex).Cells("colUnidad_Rentas").Value = "Servicio"
@@ -582,6 +582,11 @@ Partial Public Class frmFacturasE
         Return dtbEstaciones
     End Function
 
+    ' Not yet joined: the checks of the Envios search.
+    Private Function ValidaDatosInicio() As Boolean
+        Return False
+    End Function
+
     Private Sub EstadoInicioEnvios()
         QuitarBotones()
         AgregarBoton("Procesar")
@@ -603,5 +608,19 @@ Partial Public Class frmFacturasE
         btnSeleccionaTodos.Text = "Seleccionar Todos"
         hay_seleccionados = 0
         seleccionados = False
+    End Sub
+
+    Private Sub UsrCapturaVales1_Mensaje(ByVal msg As String) Handles UsrCapturaVales1.Mensaje
+        Mensaje(msg)
+    End Sub
+
+    ''' <summary>
+    ''' Prints the invoice the Fac Creditos page has just made, as the Envios page prints.
+    ''' </summary>
+    Private Sub CtrFacturacionCreditos2_Imprimir_factura(ByVal RFC As String, ByVal Letrafolio As String, ByVal NoFacturas As Integer) Handles CtrFacturacionCreditos2.Imprimir_factura
+        RFCEmpresa = RFC
+        LetraFolio = Letrafolio
+        NoFactura = NoFacturas
+        If ImprimirDirectoCredito() <> 0 Then Mensaje("No se pudo imprimir la factura " & Letrafolio & "-" & CStr(NoFacturas))
     End Sub
 End Class

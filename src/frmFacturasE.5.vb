@@ -150,10 +150,7 @@ Partial Public Class frmFacturasE
         ClienteUnico
     End Enum
 
-    ' Not yet joined: the Envios check and the Castores Manual page.
-    Private Function ValidaDatosInicio() As Boolean
-        Return False
-    End Function
+    ' Not yet joined: the Castores Manual page.
 
     Private Sub EstadoInicio1()
         QuitarBotones()

@@ -5,12 +5,20 @@
 set -uo pipefail
 cd "$(dirname "$0")/.."
 
+# ARTIFACTS=<folder> builds there instead of the projects' bin/obj (side-by-side runs);
+# arguments are handed to the runner (e.g. -class DalmeVel.Tests.InicioTests).
 CFG="${CFG:-Release}"
-DLL="tests/DalmeVel.Tests/bin/$CFG/net48/DalmeVel.Tests.dll"
+if [ -n "${ARTIFACTS:-}" ]; then
+    BUILD_OUT=(--artifacts-path "$ARTIFACTS")
+    DLL="$ARTIFACTS/bin/DalmeVel.Tests/${CFG,,}/DalmeVel.Tests.dll"
+else
+    BUILD_OUT=()
+    DLL="tests/DalmeVel.Tests/bin/$CFG/net48/DalmeVel.Tests.dll"
+fi
 LOG="$(mktemp -t dalmevel-tests.XXXXXX)"
 trap 'rm -f "$LOG"' EXIT
 
-if ! dotnet build DalmeVel.sln -c "$CFG" -nologo; then
+if ! dotnet build DalmeVel.sln -c "$CFG" "${BUILD_OUT[@]}" -nologo -clp:ErrorsOnly; then
     echo "Build failed."
     echo "0 passed, 0 failed"
     exit 1
@@ -24,8 +32,12 @@ if [ ! -f "$RUNNER" ]; then
     exit 1
 fi
 
+# The tests' stand-in server listens on a free loopback port, written into their config.
+PORT="$(python3 -c 'import socket; s=socket.socket(); s.bind(("127.0.0.1", 0)); print(s.getsockname()[1])')"
+sed -i -E "s#127\.0\.0\.1:[0-9]+#127.0.0.1:$PORT#g" "$DLL.config"
+
 MONO_IOMAP=all timeout "${TEST_TIMEOUT:-1800}" \
-    xvfb-run -a mono "$RUNNER" "$DLL" -parallel none 2>&1 | tee "$LOG"
+    xvfb-run -a mono "$RUNNER" "$DLL" -parallel none "$@" 2>&1 | tee "$LOG"
 rc=${PIPESTATUS[0]}
 
 # "=== TEST EXECUTION SUMMARY ===" then "   DalmeVel.Tests  Total: N, Errors: E, Failed: F, Skipped: S, Time: ..."
