@@ -12,9 +12,10 @@ SERVIDOR=$!
 trap 'kill $SERVIDOR 2>/dev/null || true' EXIT
 sleep 2
 
-export MONO_IOMAP=all
+# The program writes its files (config, logs, extracted invoices) beside itself.
+cd src/bin/Release/net48
 if [ -n "${DISPLAY:-}" ]; then
-    mono src/bin/Release/net48/DalmeVel.exe "$USUARIO"
+    mono DalmeVel.exe "$USUARIO"
 else
-    xvfb-run -a mono src/bin/Release/net48/DalmeVel.exe "$USUARIO"
+    xvfb-run -a mono DalmeVel.exe "$USUARIO"
 fi

@@ -325,9 +325,9 @@ Partial Public Class ctrFacturacionCreditos
             tipo_tradicional = "qrySIO_ProcesaNotasDetalle"
         End If
 
-        fila = dgResultadosFacturas.CurrentCell.RowIndex
+        fila = dgTradicionalFacturas.CurrentCell.RowIndex
         DTqrySIO8_Sel_MovtosDetporCte.Clear()
-        llena_grid_tradicional_procesa_detalle(tipo_tradicional, dgResultadosFacturas.Rows(fila).Cells("CTE").Value.ToString(), dgResultadosFacturas.Rows(fila).Cells("INTAREA").Value.ToString(), dgResultadosFacturas.Rows(fila).Cells("INTDEPTO").Value.ToString(), dtTradicionalFechaCorte.Value)
+        llena_grid_tradicional_procesa_detalle(tipo_tradicional, dgTradicionalFacturas.Rows(fila).Cells("CTE").Value.ToString(), dgTradicionalFacturas.Rows(fila).Cells("INTAREA").Value.ToString(), dgTradicionalFacturas.Rows(fila).Cells("INTDEPTO").Value.ToString(), dtTradicionalFechaCorte.Value)
 
     End Sub
 
@@ -409,29 +409,180 @@ Partial Public Class ctrFacturacionCreditos
         End If
     End Sub
 
-    ' Not yet joined: processing and invoicing of the FILIALES, TRADICIONAL, OTROS, MARINO and
-    ' VALES A CREDITO tabs.
     Private Sub procesar_filial()
+
+        ' The type of movements follows the radio chosen, and stays for the row click and the
+        ' invoice.
+        If rdVales.Checked Then tipo = "11"
+        If rdNotas.Checked Then tipo = "12"
+        If rdDebito.Checked Then tipo = "8"
+
+        Try
+            DTqrySIO_Sel_MovtosDet.Clear()
+            DTqrySIO8_Sel_MovtosDetporCte.Clear()
+            llena_grid_filial_procesa(tipo)
+        Catch ex As Exception
+            MsgBox(ex.Message.ToString)
+        End Try
+
     End Sub
 
     Private Sub procesar_tradicional()
+
+        If rdTradicionalCredito.Checked Then
+            tipo_tradicional = "qrySIO_ProcesaNotasDetalleCV"
+        End If
+        If rdTradicionalTelvarex.Checked Then
+            tipo_tradicional = "qrySIO_ProcesaNotasDetalle"
+        End If
+
+        Try
+            DTqrySIO_Sel_MovtosDet.Clear()
+            DTqrySIO8_Sel_MovtosDetporCte.Clear()
+            llena_grid_tradicional_procesa(tipo_tradicional)
+        Catch ex As Exception
+            MsgBox(ex.Message.ToString)
+        End Try
+
     End Sub
 
     Private Sub procesar_otros()
+
+        ' The invoice total is the sum of its concept lines.
+        sumatorias()
+        txtOtrosTotalFactura.Text = lblOtrostotal.Text
+
     End Sub
 
     Private Sub procesar_marino()
+
+        Try
+            DTqrySIO_Marino_Sel_MovtosDet.Clear()
+            llena_grid_marino_procesa()
+        Catch ex As Exception
+            MsgBox(ex.Message.ToString)
+        End Try
+
     End Sub
 
     Private Sub guardar_filial()
+
+        If dgResultadosFacturas.RowCount <= 0 Then
+            MsgBox("No hay movimientos por facturar")
+            Exit Sub
+        End If
+
+        Try
+            Empresa_Actual = ws.ObtieneEmpresa(CInt(cboEstacion.SelectedValue))
+            folios_filiales = wsCre.qrySIO8_App_FacturasFiliales(cboEstacion.SelectedValue, Empresa_Actual.NoEmpresa, Empresa_Actual.NoEstacion, Empresa_Actual.IVA, datCorte.Value, datFechaFactura.Value, CInt(tipo), usuario_session, My.Computer.Name)
+            imprimir_folios(folios_filiales)
+        Catch ex As Exception
+            MsgBox("Error al facturar:" & ex.Message.ToString)
+        End Try
+
+        limpiar_filial()
     End Sub
 
     Private Sub guardar_tradicional()
+
+        If dgTradicionalFacturas.RowCount <= 0 Then
+            MsgBox("No hay movimientos por facturar")
+            Exit Sub
+        End If
+
+        ' The same cut as the list: only the cut day unless month-end or include-all is checked.
+        intDiaFact = IIf(chkTradicionalFinDeMes.CheckState = CheckState.Checked, 0, IIf(chkTradicionalIncluirTodo.CheckState = CheckState.Checked, 0, 1))
+
+        Try
+            Empresa_Actual = ws.ObtieneEmpresa(CInt(cboEstacion.SelectedValue))
+            folios_filiales = wsCre.qrySIO8_App_FacturasTradicional(cboEstacion.SelectedValue, Empresa_Actual.NoEmpresa, Empresa_Actual.NoEstacion, Empresa_Actual.IVA, CInt(txtTradicionalIDCliente.Text), dtTradicionalFechaCorte.Value, dtTradicionalFechaFactura.Value, intDiaFact, usuario_session, My.Computer.Name, "", "", txtTradicionalObservaciones.Text, tipo_tradicional)
+            imprimir_folios(folios_filiales)
+        Catch ex As Exception
+            MsgBox("Error al facturar:" & ex.Message.ToString)
+        End Try
+
+        limpiar_tradicional()
+    End Sub
+
+    ''' <summary>
+    ''' Each invoice of the folio ranges is announced and printed, as the marine ones are.
+    ''' </summary>
+    Private Sub imprimir_folios(ByVal folios() As wsCreditos.clsFacturasFiliales)
+
+        If folios.Length = 0 Then
+            MsgBox("No hay movimientos por facturar")
+            Exit Sub
+        End If
+
+        For Each folio As wsCreditos.clsFacturasFiliales In folios
+            For n As Integer = folio.intFolioIni To folio.intFolioFin
+                MsgBox("Factura registrada:" & folio.strletrafolio & "-" & n)
+                RaiseEvent Imprimir_factura(Empresa_Actual.RFCEmpresa, folio.strletrafolio, n)
+            Next
+        Next
+
     End Sub
 
     Private Sub guardar_otros()
+
+        If CDbl(txtOtrosNocliente.Text) = 0 Then
+            MsgBox("Seleccione el cliente")
+            Exit Sub
+        End If
+
+        If cboOtrosSucursal.SelectedValue <= 0 Then
+            MsgBox("Sucursal Invalida")
+            Exit Sub
+        End If
+
+        If dgOtrosConceptos.RowCount <= 0 Then
+            MsgBox("No hay conceptos por facturar")
+            Exit Sub
+        End If
+
+        Dim factura As wsCreditos.clsFacturasFiliales() = Nothing
+        Dim detalle As Integer = 0
+        Dim decimales As Integer = IIf(chkOtrosDosDecimales.Checked, 1, 0)
+        Dim r As DataGridViewRow
+        Try
+            Empresa_Actual = ws.ObtieneEmpresa(CInt(cboEstacion.SelectedValue))
+            ' The first line issues the invoice; the next ones are added to its folio.
+            For Each r In dgOtrosConceptos.Rows
+                factura = wsCre.qrySIO8_App_FacturasOtros_V2(cboEstacion.SelectedValue, CInt(cboOtrosSucursal.SelectedValue), CInt(CType(cboOtrosSucursal.SelectedItem, DataRowView)("intDepto")), CInt(txtOtrosNocliente.Text), dtOtrosFecha.Value, usuario_session, My.Computer.Name, txtOtrosObservaciones.Text, txtOtrosformaPago.Text, txtOtrosCuentaPago.Text, detalle,
+                                                             CInt(r.Cells("NOPRODUCTO").Value), r.Cells("CANTIDAD").Value, r.Cells("SUBTOTAL").Value / r.Cells("CANTIDAD").Value, r.Cells("PTAJEIVA").Value / 100, r.Cells("SUBTOTAL").Value, r.Cells("IVA").Value, r.Cells("IMPORTE").Value, "", decimales)
+                detalle = factura(0).intFolioIni
+            Next
+            imprimir_folios(factura)
+        Catch ex As Exception
+            MsgBox("Error al facturar:" & ex.Message.ToString)
+        End Try
+
+        limpiar_otros()
     End Sub
 
     Private Sub guardar_valesacredito()
+
+        If LBLVCNOFACTURA.Text = "" Then
+            MsgBox("Seleccione la factura")
+            Exit Sub
+        End If
+
+        If Val(txtVCNoCliente.Text) = 0 Then
+            MsgBox("Seleccione el cliente")
+            Exit Sub
+        End If
+
+        If cboVCSucursal.SelectedValue <= 0 Then
+            MsgBox("Sucursal Invalida")
+            Exit Sub
+        End If
+
+        Try
+            MsgBox(wsCre.qrySIO8_MigrarFacturaVales_A_Credito(cboEstacion.SelectedValue, CInt(LBLVCNOFACTURA.Text), LBLVCLETRAFOLIO.Text, txtVCRFC.Text, CInt(txtVCNoCliente.Text), CInt(cboVCSucursal.SelectedValue), CInt(CType(cboVCSucursal.SelectedItem, DataRowView)("intDepto"))))
+        Catch ex As Exception
+            MsgBox("Error al facturar:" & ex.Message.ToString)
+        End Try
+
+        limpiar_valesacredito()
     End Sub
 End Class

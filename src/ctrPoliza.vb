@@ -48,7 +48,7 @@ Public Class ctrPoliza
     Public Function BuscaVentas(strEstacion As String, datfecha As Date)
         Dim status As Integer = 0
         Try
-            wsCre.Url = "http://servidor.example/Creditos/Service1.asmx"
+            wsCre.Url = "http://" + ws.Url.Split("/")(2) & "/Creditos/Service1.asmx"
             Dim dt As DataTable = Nothing
             Dim dt2 As DataTable = Nothing
             Dim lst As New List(Of wsCreditos.clsPreciosCondensado)

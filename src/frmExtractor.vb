@@ -148,15 +148,15 @@ Public Class frmExtractor
     End Sub
 
     ''' <summary>
-    ''' Downloads one document of the given type from the service on port 8090. Returns False when
-    ''' the body is empty.
+    ''' Downloads one document of the given type from the document portal (setting
+    ''' PortalDocumentos). Returns False when the body is empty.
     ''' </summary>
     Public Function obtener_archivos_konesh(ByVal rfc As String, ByVal strletrafolio As String, ByVal intFolio As Integer, ByVal Tipo As String, ByVal Cancelado As String)
         Dim url As String
         Dim oRequest As HttpWebRequest
         Dim arrBuffer As Byte()
         Dim i As Integer
-        url = "http://172.20.2.99:8090/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}"
+        url = System.Configuration.ConfigurationManager.AppSettings("PortalDocumentos") & "/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}"
         url = String.Format(url, rfc, strletrafolio, intFolio, UCase(Tipo))
         oRequest = WebRequest.Create(url)
         oRequest.Method = "GET"
@@ -190,15 +190,15 @@ Public Class frmExtractor
     End Function
 
     ''' <summary>
-    ''' Same as obtener_archivos_konesh but against the service on port 8085. It is used for the CFD
-    ''' listing, and only for PDF.
+    ''' Same as obtener_archivos_konesh (in production against the CFD portal). It is used for the
+    ''' CFD listing, and only for PDF.
     ''' </summary>
     Public Function obtener_archivos_konesh_CFD(ByVal rfc As String, ByVal strletrafolio As String, ByVal intFolio As Integer, ByVal Tipo As String, ByVal Cancelado As String)
         Dim url As String
         Dim oRequest As HttpWebRequest
         Dim arrBuffer As Byte()
         Dim i As Integer
-        url = "http://172.20.2.100:8085/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}"
+        url = System.Configuration.ConfigurationManager.AppSettings("PortalDocumentos") & "/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}"
         url = String.Format(url, rfc, strletrafolio, intFolio, UCase(Tipo))
         oRequest = WebRequest.Create(url)
         oRequest.Method = "GET"

@@ -216,7 +216,7 @@ Public Class frmExtractorFacturas
 
     Function obtener_archivos_konesh(ByVal rfc As String, ByVal strletrafolio As String, ByVal intFolio As Integer, ByVal Tipo As String, ByVal Cancelado As String)
 
-        Dim URL As String = "http://172.20.2.99:8090/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}"
+        Dim URL As String = System.Configuration.ConfigurationManager.AppSettings("PortalDocumentos") & "/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}"
 
         Dim strSolicitud As String = String.Format(URL, rfc, strletrafolio, intFolio, UCase(Tipo))
         Dim SolicitudReq As HttpWebRequest = DirectCast(WebRequest.Create(strSolicitud), HttpWebRequest)
@@ -280,7 +280,11 @@ Public Class frmExtractorFacturas
         btnExtraer.Visible = True
         ' Only the SIO8 folder is opened; KONESH files are saved in the sibling KONESH\XML and
         ' KONESH\PDF folders.
-        Process.Start("explorer.exe", "C:\GalnodorSystem\Temporales\XEE010101EE5\SIO8")
+        Try
+            Process.Start("explorer.exe", "C:\GalnodorSystem\Temporales\XEE010101EE5\SIO8")
+        Catch ex As Exception
+            ' Where there is no Explorer (as under mono) the folder is not opened; the form still closes.
+        End Try
         Me.Close()
     End Sub
 
@@ -293,7 +297,7 @@ Public Class frmExtractorFacturas
 
     Function obtener_archivos_konesh_CFD(ByVal rfc As String, ByVal strletrafolio As String, ByVal intFolio As Integer, ByVal Tipo As String, ByVal Cancelado As String)
 
-        Dim URL As String = "http://172.20.2.100:8085/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}"
+        Dim URL As String = System.Configuration.ConfigurationManager.AppSettings("PortalDocumentos") & "/CFDPortalWs/getDocumento?rfcemisor={0}&serie={1}&folio={2}&tipo={3}"
 
         Dim strSolicitud As String = String.Format(URL, rfc, strletrafolio, intFolio, UCase(Tipo))
         Dim SolicitudReq As HttpWebRequest = DirectCast(WebRequest.Create(strSolicitud), HttpWebRequest)

@@ -582,9 +582,17 @@ Partial Public Class frmFacturasE
         Return dtbEstaciones
     End Function
 
-    ' Not yet joined: the checks of the Envios search.
+    ''' <summary>
+    ''' The check of the Envios search that buscar_facturas leaves out: a station of the list must
+    ''' be chosen (a name typed in the combo that is not in the list gives none).
+    ''' </summary>
     Private Function ValidaDatosInicio() As Boolean
-        Return False
+        If cboEstacion.SelectedValue Is Nothing Then
+            Mensaje("Seleccione una estacion de la lista")
+            cboEstacion.Focus()
+            Return False
+        End If
+        Return True
     End Function
 
     Private Sub EstadoInicioEnvios()
@@ -610,6 +618,41 @@ Partial Public Class frmFacturasE
         seleccionados = False
     End Sub
 
+    ''' <summary>
+    ''' Ticks every listed invoice, or unticks them all when this button ticked them.
+    ''' </summary>
+    Private Sub btnSeleccionaTodos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSeleccionaTodos.Click
+        seleccionados = Not seleccionados
+        For Each f As DataGridViewRow In dgListaFacturaCreditos.Rows
+            f.Cells(0).Value = seleccionados
+        Next
+        If seleccionados Then
+            hay_seleccionados = dgListaFacturaCreditos.Rows.Count
+            btnSeleccionaTodos.Text = "Quitar Seleccion"
+        Else
+            hay_seleccionados = 0
+            btnSeleccionaTodos.Text = "Seleccionar Todos"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Enter on the station passes to the next field, the initial date.
+    ''' </summary>
+    Private Sub cboEstacion_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cboEstacion.KeyDown
+        If e.KeyCode = Keys.Enter Then Me.SelectNextControl(cboEstacion, True, True, True, True)
+    End Sub
+
+    ''' <summary>
+    ''' The listed invoices are those of the station searched: when another station of the list is
+    ''' chosen the same search is made for it. Nothing is searched while the list is empty (as when
+    ''' the combo is filled at start).
+    ''' </summary>
+    Private Sub cboEstacion_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboEstacion.SelectedValueChanged
+        If dgListaFacturaCreditos.Rows.Count > 0 AndAlso cboEstacion.SelectedValue IsNot Nothing Then
+            buscar_facturas()
+        End If
+    End Sub
+
     Private Sub UsrCapturaVales1_Mensaje(ByVal msg As String) Handles UsrCapturaVales1.Mensaje
         Mensaje(msg)
     End Sub
@@ -619,7 +662,7 @@ Partial Public Class frmFacturasE
     ''' </summary>
     Private Sub CtrFacturacionCreditos2_Imprimir_factura(ByVal RFC As String, ByVal Letrafolio As String, ByVal NoFacturas As Integer) Handles CtrFacturacionCreditos2.Imprimir_factura
         RFCEmpresa = RFC
-        LetraFolio = Letrafolio
+        Me.LetraFolio = Letrafolio
         NoFactura = NoFacturas
         If ImprimirDirectoCredito() <> 0 Then Mensaje("No se pudo imprimir la factura " & Letrafolio & "-" & CStr(NoFacturas))
     End Sub

@@ -62,11 +62,13 @@ Public Class frmReporteComisionVales
     End Sub
 
     Private Sub BarraMenu_Cerrar() Handles BarraMenu.Cerrar
+        Me.Close()
         Me.Dispose()
     End Sub
 
     Private Sub frmReporteComisionVales_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
+            Close()
             Dispose()
         End If
     End Sub

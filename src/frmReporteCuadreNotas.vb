@@ -48,9 +48,14 @@ Public Class frmReporteCuadreNotas
         cboMes.Items.Add("10.Octubre")
         cboMes.Items.Add("11.Noviembre")
         cboMes.Items.Add("12.Diciembre")
-        ' Preselects the previous month: in March (3) index 1 is "2.Febrero". In January this
-        ' gives -1, which leaves no month selected.
-        cboMes.SelectedIndex = Date.Now.Month - 2
+        ' Preselects the previous month: in March (3) index 1 is "2.Febrero". In January that is
+        ' December of last year.
+        If Date.Now.Month = 1 Then
+            cboAnio.SelectedItem = Date.Now.Year - 1
+            cboMes.SelectedIndex = 11
+        Else
+            cboMes.SelectedIndex = Date.Now.Month - 2
+        End If
 
         AgregaBindings()
     End Sub
@@ -94,11 +99,12 @@ Public Class frmReporteCuadreNotas
     End Sub
 
     Private Sub BarraMenu_Cerrar() Handles BarraMenu.Cerrar
+        Me.Close()
         Me.Dispose()
     End Sub
 
     Private Sub frmReporteComisionVales_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        If e.KeyCode = Keys.Escape Then Me.Dispose()
+        If e.KeyCode = Keys.Escape Then Me.Close() : Me.Dispose()
     End Sub
 
     Private Sub generar_reporte()

@@ -69,6 +69,7 @@ Public Class frmReporteListadoDeTransaccionesUG
     End Sub
 
     Private Sub BarraMenu_Cerrar() Handles BarraMenu.Cerrar
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -77,6 +78,7 @@ Public Class frmReporteListadoDeTransaccionesUG
     ''' </summary>
     Private Sub frmReporteListadoTransaccionesUG(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyClass.KeyDown
         If e.KeyCode = Keys.Escape Then
+            Me.Close()
             Me.Dispose()
         End If
     End Sub
@@ -224,7 +226,7 @@ Public Class frmReporteListadoDeTransaccionesUG
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
         If cboEstacion.Enabled = False Then
             cboEstacion.Enabled = True
-            Param.NoEstacion = cboEstacion.SelectedIndex
+            Param.NoEstacion = cboEstacion.SelectedValue
         Else
             cboEstacion.Enabled = False
             Param.NoEstacion = 0

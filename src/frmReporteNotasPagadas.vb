@@ -94,10 +94,11 @@ Public Class frmReporteNotasPagadas
         End Select
     End Sub
     Private Sub BarraMenu_Cerrar() Handles BarraMenu.Cerrar
+        Close()
         Dispose()
     End Sub
     Private Sub frmReporteComisionVales_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
-        If e.KeyCode = Keys.Escape Then Dispose()
+        If e.KeyCode = Keys.Escape Then Close() : Dispose()
     End Sub
 #End Region
 

@@ -55,7 +55,7 @@ Partial Class usrCapturaVales
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle())
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
-        Me.TableLayoutPanel1.Controls.Add(Me.lblValesBajas, 1, 5)
+        Me.TableLayoutPanel1.Controls.Add(Me.lblValesBajas, 0, 6)
         Me.TableLayoutPanel1.Controls.Add(Me.txtNoVale, 1, 3)
         Me.TableLayoutPanel1.Controls.Add(Me.Label3, 0, 3)
         Me.TableLayoutPanel1.Controls.Add(Me.Label2, 0, 2)

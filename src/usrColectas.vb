@@ -412,7 +412,7 @@ Public Class usrColectas
         dtResumen.TableName = "DataSet1"
         With Me.frmReporte
             .Datos = dtResumen
-            .PathReporte = "E:\RESPALDO MAQUINA DG\PROYECTOS TF\Facturacion\SIO8\SIO8Debugger2\bin\Debug\rptResumenColectas.rdlc"
+            .PathReporte = My.Settings.ReportesPoliza & "rptResumenColectas.rdlc"
             .Maximizado = True
             .Tipo_Consulta = frmViewer.TipoConsulta.Datos
             .Impresora = strImpresora

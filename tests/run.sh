@@ -36,7 +36,7 @@ fi
 PORT="$(python3 -c 'import socket; s=socket.socket(); s.bind(("127.0.0.1", 0)); print(s.getsockname()[1])')"
 sed -i -E "s#127\.0\.0\.1:[0-9]+#127.0.0.1:$PORT#g" "$DLL.config"
 
-MONO_IOMAP=all timeout "${TEST_TIMEOUT:-1800}" \
+timeout "${TEST_TIMEOUT:-1800}" \
     xvfb-run -a mono "$RUNNER" "$DLL" -parallel none "$@" 2>&1 | tee "$LOG"
 rc=${PIPESTATUS[0]}
 

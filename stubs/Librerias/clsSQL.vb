@@ -46,7 +46,7 @@ Namespace RG.Functions
 
         Public Function ObtieneDatatable(ByVal timeout As Integer) As DataTable
             Dim carpeta As String = ConfigurationManager.AppSettings("DatosEstaciones")
-            Dim aqui As String = Path.GetDirectoryName(GetType(clsSQL).Assembly.Location)
+            Dim aqui As String = Path.GetDirectoryName(New Uri(GetType(clsSQL).Assembly.CodeBase).LocalPath)
             If String.IsNullOrEmpty(carpeta) Then carpeta = "DatosEstaciones"
             carpeta = Path.Combine(aqui, carpeta)
             Dim archivo As String = Path.Combine(carpeta, BaseDatos & ".xml")

@@ -14,8 +14,9 @@ Imports System.Xml.Serialization
 ''' names the method and carries one child per parameter, named as the parameter; the reply is
 ''' &lt;MethodResponse&gt;&lt;MethodResult&gt;...&lt;/MethodResult&gt;&lt;/MethodResponse&gt; in the same XML
 ''' namespace (http://tempuri.org/ for most services, wsVales' own for wsVales). The service
-''' method's own declared types drive the serializers; a method declared As Object is written with
-''' xsi:type (the value's run-time type is given to the serializer as an extra type).
+''' method's own declared types drive the serializers; a method declared As Object, here or in the
+''' program's proxy, is written with xsi:type (the value's run-time type is given to the serializer
+''' as an extra type).
 ''' An exception from the method becomes a SOAP Fault (HTTP 500) with its message, which the proxy
 ''' raises as a SoapException with that text.
 ''' </summary>
@@ -69,10 +70,12 @@ Public Module Despachador
                              w.WriteStartElement(metodo.Name & "Response", ns)
                              If metodo.ReturnType IsNot GetType(Void) Then
                                  Dim extras As Type() = Nothing
-                                 If metodo.ReturnType Is GetType(Object) AndAlso resultado IsNot Nothing Then
+                                 Dim tipo As Type = metodo.ReturnType
+                                 If (tipo Is GetType(Object) OrElse ProxyDevuelveObject(servicio, metodo.Name)) AndAlso resultado IsNot Nothing Then
                                      extras = TiposExtra(resultado.GetType())
+                                     tipo = GetType(Object)
                                  End If
-                                 Serializador(metodo.ReturnType, metodo.Name & "Result", ns, extras).Serialize(w, resultado)
+                                 Serializador(tipo, metodo.Name & "Result", ns, extras).Serialize(w, resultado)
                              End If
                              w.WriteEndElement()
                          End Sub)
@@ -130,6 +133,21 @@ Public Module Despachador
             If TypeOf n Is XmlElement AndAlso String.Equals(n.LocalName, nombre, StringComparison.OrdinalIgnoreCase) Then Return n
         Next
         Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' True when the program's proxy of this service (DalmeVel.&lt;service class name&gt;) declares the
+    ''' method As Object: its reply then needs xsi:type, whatever concrete type the service declares.
+    ''' </summary>
+    Private Function ProxyDevuelveObject(ByVal servicio As Object, ByVal nombre As String) As Boolean
+        Dim espacio As String = "DalmeVel." & servicio.GetType().Name
+        For Each t As Type In GetType(DalmeVel.wsCreditos.Service1).Assembly.GetTypes()
+            If t.Namespace = espacio AndAlso GetType(System.Web.Services.Protocols.SoapHttpClientProtocol).IsAssignableFrom(t) Then
+                Dim m As MethodInfo = t.GetMethods().FirstOrDefault(Function(x) x.Name = nombre)
+                If m IsNot Nothing Then Return m.ReturnType Is GetType(Object)
+            End If
+        Next
+        Return False
     End Function
 
     ''' <summary>

@@ -1,5 +1,6 @@
 ' Stand-in for the company's web services (not rebuilt). The HTTP side: an HttpListener on
-' 127.0.0.1 that serves the seven service paths the program's proxies use.
+' 127.0.0.1 that serves the seven service paths the program's proxies use (and the document
+' portal's GET /CFDPortalWs/getDocumento).
 
 Imports System.IO
 Imports System.Net
@@ -10,7 +11,7 @@ Imports System.Threading
 ''' The stand-in server. Iniciar(puerto, carpetaDatos) loads the data and listens on
 ''' http://127.0.0.1:puerto/; Detener() stops it. On a service path a POST is a SOAP call (see
 ''' Despachador) and a GET answers 200 with a small page (what Tools.ValidaServicios probes);
-''' any other path answers 404.
+''' /CFDPortalWs/getDocumento answers a stored invoice file; any other path answers 404.
 ''' </summary>
 Public Class Servidor
 
@@ -113,7 +114,18 @@ Public Class Servidor
         Dim servicio As Servicio = Nothing
         Dim detalle As String = ""
         Try
-            If Not Rutas.TryGetValue(ruta, servicio) Then
+            If String.Equals(ruta, "/CFDPortalWs/getDocumento", StringComparison.OrdinalIgnoreCase) Then
+                ' The document portal (plain GET): the stored file rfcemisor-serie-folio.tipo as is.
+                Dim q = ctx.Request.QueryString
+                Dim tipo As String = If(q("tipo"), "").ToUpper
+                cuerpo = wsFactura.Envios.ArchivoGuardado(q("rfcemisor") & "-" & q("serie") & "-" & q("folio") & "." & tipo.ToLower, tipo)
+                tipoContenido = If(tipo = "PDF", "application/pdf", "text/xml; charset=utf-8")
+                If cuerpo Is Nothing Then
+                    codigo = 404
+                    tipoContenido = "text/plain; charset=utf-8"
+                    cuerpo = Encoding.UTF8.GetBytes("No existe el documento")
+                End If
+            ElseIf Not Rutas.TryGetValue(ruta, servicio) Then
                 codigo = 404
                 cuerpo = Encoding.UTF8.GetBytes("<html><body>No encontrado: " & WebUtility.HtmlEncode(ruta) & "</body></html>")
             ElseIf ctx.Request.HttpMethod = "POST" Then

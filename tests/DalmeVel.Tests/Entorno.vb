@@ -15,6 +15,10 @@ Public Module Entorno
     ''' <summary>The button a message box with Yes/No (or OK/Cancel) gets.</summary>
     Public Respuesta As DialogResult = DialogResult.Yes
     Private ReadOnly manejadores As New List(Of KeyValuePair(Of Type, Action(Of Form)))
+    ' The modal forms seen: the program never disposes its dialogs, and mono's finalizer can
+    ' fail on one whose owner is gone, so each is disposed when the next test begins (not the
+    ' wait form, which the program shares).
+    Private ReadOnly vistos As New List(Of Form)
 
     ''' <summary>
     ''' Starts the server the first time; later calls reload its data, so every test begins
@@ -41,6 +45,10 @@ Public Module Entorno
         End If
         Mensajes.Clear()
         manejadores.Clear()
+        For Each v As Form In vistos
+            If Not v.IsDisposed Then v.Dispose()
+        Next
+        vistos.Clear()
         Respuesta = DialogResult.Yes
         Vigilar()
     End Sub
@@ -118,6 +126,7 @@ Public Module Entorno
     Private Sub vigia_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles vigia.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             If Not f.Modal OrElse Not f.Visible Then Continue For
+            If Not vistos.Contains(f) AndAlso Not TypeOf f Is Tools.frmWait Then vistos.Add(f)
             Dim m = manejadores.FirstOrDefault(Function(k) k.Key.IsInstanceOfType(f))
             If m.Value IsNot Nothing Then
                 manejadores.Remove(m)
