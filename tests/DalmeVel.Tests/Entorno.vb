@@ -16,8 +16,8 @@ Public Module Entorno
     Public Respuesta As DialogResult = DialogResult.Yes
     Private ReadOnly manejadores As New List(Of KeyValuePair(Of Type, Action(Of Form)))
     ' The modal forms seen: the program never disposes its dialogs, and mono's finalizer can
-    ' fail on one whose owner is gone, so each is disposed when the next test begins (not the
-    ' wait form, which the program shares).
+    ' fail on one whose owner is gone, so each is disposed when the next test begins, with the
+    ' windows a test left open (not the wait form, which the program shares).
     Private ReadOnly vistos As New List(Of Form)
 
     ''' <summary>
@@ -45,7 +45,7 @@ Public Module Entorno
         End If
         Mensajes.Clear()
         manejadores.Clear()
-        For Each v As Form In vistos
+        For Each v As Form In vistos.Concat(Application.OpenForms.Cast(Of Form)().Where(Function(o) Not TypeOf o Is Tools.frmWait)).ToArray()
             If Not v.IsDisposed Then v.Dispose()
         Next
         vistos.Clear()
