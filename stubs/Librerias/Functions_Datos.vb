@@ -15,7 +15,10 @@ Namespace RG.Functions_Datos
         ''' </summary>
         Public Function LeerXML(ByVal path As String, ByVal xpath As String) As String
             Dim doc As New XmlDocument
-            doc.Load(path)
+            ' Opened as a file (as File.Exists and XmlDocument.Save see the path), not read as a URI.
+            Using archivo As New FileStream(path, FileMode.Open, FileAccess.Read)
+                doc.Load(archivo)
+            End Using
             Dim nodo As XmlNode = doc.SelectSingleNode(xpath)
             If nodo Is Nothing Then Return ""
             Return nodo.InnerText

@@ -16,6 +16,8 @@ Public Class InicioTests
 
     <Fact>
     Public Sub UsuarioConTodosLosPermisos_MenuEnOrdenEnviosYEstacionesDelUsuario()
+        ' The first start: no settings file beside the program yet.
+        IO.File.Delete(Application.StartupPath & "\DalmeVelConfig.xml")
         Dim f = Entorno.Principal("ADMIN")
         Try
             Assert.Equal({"Envios", "Castores Manual", "Rentas", "Polizas", "Captura Notas", "Captura Vales", "Reportes", "Colectas", "Fac Creditos"}, Menu(f))
