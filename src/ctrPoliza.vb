@@ -560,7 +560,7 @@ Public Class ctrPoliza
                 txtReferencia.Text = dgResultados.Rows(fila).Cells("REFERENCIA").Value.ToString
                 txtDebe.Text = dgResultados.Rows(fila).Cells("DEBE").Value.ToString
                 txtHaber.Text = dgResultados.Rows(fila).Cells("HABER").Value.ToString
-                dgResultados.Rows.RemoveAt(fila)
+                CType(dgResultados.Rows(fila).DataBoundItem, DataRowView).Delete()
                 verifica_sumatorias()
                 txtIDCuenta.Focus()
         End Select

@@ -153,7 +153,7 @@ Public Class PolizasTests
     End Sub
 
     <Fact>
-    Public Sub CapturaManual_CuentaPorNumeroAgregarYEditarDeVuelta()
+    Public Sub CapturaManual_CuentaPorNumeroAgregarEditarDeVueltaYGuardar()
         Dim f = Polizas(Dia4)
         Try
             Entorno.Pulsar(f, "Procesar")
@@ -177,8 +177,17 @@ Public Class PolizasTests
                 Assert.Equal("250.00", .txtDebe.Text)
                 Assert.Equal(6, .dgResultados.RowCount)
                 Assert.Equal("98,042.00", .txtSumaDebe.Text)
+
+                ' Edited and added again: the new amount once, then a further line after it.
+                Enter(.txtIDCuenta)
+                .txtDebe.Text = "400"
+                .cmdAgregar.PerformClick()
+                Linea(f, "8", "", "400")
+                Assert.Equal(Calculada.Concat({"1102-001-0577|400.00|0.00", "4201-001-0577|0.00|400.00"}), Lineas(f))
             End With
-            Assert.Empty(Entorno.Mensajes)
+            Entorno.Pulsar(f, "Guardar")
+            Assert.Equal({"Poliza Capturada Exitosamente!"}, Entorno.Mensajes)
+            Assert.Equal({"1102-001-0577|400|0", "4201-001-0577|0|400"}, Guardadas("03 PI4").Skip(6).Select(Function(r) CStr(r("strCuenta")) & "|" & CStr(r("dblDebe")) & "|" & CStr(r("dblHaber"))))
         Finally
             Cerrar(f)
         End Try
