@@ -45,8 +45,8 @@ Partial Public Class ctrFacturacionCreditos
             Exit Sub
         End If
 
-        ' Cleared so values from the previous product never carry into the new row if the catalog
-        ' is closed without a pick.
+        ' Cleared so a catalog closed without a pick is seen as no pick and adds no row with values
+        ' of the previous product.
         Variables.CatalogoProducto = ""
         Variables.CatalogoNombreProducto = ""
         Variables.CatalogoPrecioProducto = 0
@@ -68,7 +68,7 @@ Partial Public Class ctrFacturacionCreditos
             txtOtrosProducto.Text = "SELECCIONE PRODUCTO"
         End If
 
-        If IsNumeric(txtOtrosCantidad.Text) Then
+        If Variables.CatalogoProducto <> "" Then
 
 
             ' For example, quantity 3 at price 21.50 gives an amount of 64.50.

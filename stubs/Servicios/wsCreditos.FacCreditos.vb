@@ -284,8 +284,8 @@ Partial Public Class wsCreditos
             Dim nombre As String = Datos.Tabla("ProductosNotas").Select("", "fecha").Where(Function(r) Datos.Igual(r("strEstacion"), strestacion) AndAlso CInt(r("intProducto")) = intproducto).Select(Function(r) CStr(r("Nombre"))).LastOrDefault()
             If nombre Is Nothing Then Throw New Exception("No existe el producto " & intproducto)
             Dim linea As New DalmeVel.wsFactura.FacturaDet With {.Partida = 1, .TipoProd = 1, .Producto = intproducto, .Unidad = 1, .Cantidad = dblCantidad,
-                                                                 .PrecioU = Math.Round(dblPrecioU, If(decimales = 1, 2, 4)), .IVA = dblIVA, .Subtotal = Math.Round(dblSubtotal_Detalle, 2),
-                                                                 .MontoIVA = Math.Round(dblMontoIVA_DETALLE, 2), .Total = Math.Round(dbltotal_DETALLE, 2), .Descripcion = nombre}
+                                                                 .PrecioU = Math.Round(dblPrecioU, If(decimales = 1, 2, 4), MidpointRounding.AwayFromZero), .IVA = dblIVA, .Subtotal = Math.Round(dblSubtotal_Detalle, 2, MidpointRounding.AwayFromZero),
+                                                                 .MontoIVA = Math.Round(dblMontoIVA_DETALLE, 2, MidpointRounding.AwayFromZero), .Total = Math.Round(dbltotal_DETALLE, 2, MidpointRounding.AwayFromZero), .Descripcion = nombre}
             Dim serie As String = CStr(empresa("LetraFolio"))
             If detalle = 0 Then
                 Dim resultado As DalmeVel.wsFactura.Resultado = GuardarFactura(empresa, strestacion, lngCliente, datfecha, 5, usuario, maquina, srtTipoPago, strcuentapago, strObs, dblIVA, New List(Of DalmeVel.wsFactura.FacturaDet) From {linea})

@@ -210,7 +210,7 @@ Public Class FacCreditosTests
     End Sub
 
     <Fact>
-    Public Sub Otros_ClienteSucursalYConceptos_FacturaUnaConSusLineas()
+    Public Sub Otros_ClienteSucursalYConceptos_FacturaUnaConSusLineasYElTotalDePantalla()
         Dim f = Pagina(2)
         Try
             With f.CtrFacturacionCreditos2
@@ -219,7 +219,7 @@ Public Class FacCreditosTests
                 ElegirCliente("1001")
                 Clic(.lblOtrosCliente)
                 .cboOtrosSucursal.SelectedValue = 2
-                For Each concepto In {New With {.Cantidad = "10", .Producto = "32011"}, New With {.Cantidad = "2", .Producto = "50001"}}
+                For Each concepto In {New With {.Cantidad = "2.5", .Producto = "32011"}, New With {.Cantidad = "3", .Producto = "50001"}}
                     .txtOtrosCantidad.Text = concepto.Cantidad
                     Dim producto As String = concepto.Producto
                     AlAbrir(Of DalmeVel.frmCatalogo)(Sub(d)
@@ -228,15 +228,22 @@ Public Class FacCreditosTests
                                                             End Sub)
                     Clic(.lblOtrosProducto)
                 Next
+                ' The catalogue closed with its X picks nothing and adds no line.
+                .txtOtrosCantidad.Text = "1"
+                AlAbrir(Of DalmeVel.frmCatalogo)(Sub(d) d.Close())
+                Clic(.lblOtrosProducto)
+                Assert.Equal("SELECCIONE PRODUCTO", .txtOtrosProducto.Text)
+                Assert.Equal(2, .dgOtrosConceptos.RowCount)
+                ' 2.5 L of MAGNA at 23.49 is 58.725: the screen and the stored invoice round it to 58.73.
                 Entorno.Pulsar(f, "Procesar")
-                Assert.Equal(FormatCurrency(424.9, 2), .txtOtrosTotalFactura.Text)
+                Assert.Equal(FormatCurrency(343.73, 2), .txtOtrosTotalFactura.Text)
                 .txtOtrosObservaciones.Text = "ACEITE Y COMBUSTIBLE"
                 Entorno.Pulsar(f, "Facturar")
                 Dim folio = Registrada()
                 Dim enc = Factura(folio(0), CInt(folio(1)))
                 Assert.Equal(1001, CInt(enc("ClienteUnico")))
                 Assert.Equal(5, CInt(enc("Tipo")))
-                Assert.Equal(424.9D, CDec(enc("Total")))
+                Assert.Equal(343.73D, CDec(enc("Total")))
                 Assert.Equal("Transferencia", enc("TipoPago"))
                 Assert.Equal({"MAGNA", "ACEITE MULTIGRADO 1 LT"}, Partidas(folio(0), CInt(folio(1)), "Descripcion"))
                 Assert.Equal({"1", "2"}, Partidas(folio(0), CInt(folio(1)), "Partida"))
