@@ -239,8 +239,6 @@ Partial Public Class frmFacturasE
 
                     Case "Guardar e Imprimir"
                         ObtenerTransacciones_Rentas()
-                        ' Only this branch refreshes cliente_actual and clientecredito_actual from
-                        ' CtrDatos1 before saving.
                         cliente_actual = CtrDatos1.Cliente
                         clientecredito_actual = CtrDatos1.ClienteCredito
                         If Guardar() Then

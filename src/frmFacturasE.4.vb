@@ -463,6 +463,7 @@ Partial Public Class frmFacturasE
         txtCuenta_Renta.Text = CtrDatos1.CuentaPago(0)
         dgrentas.Enabled = True
         clientecredito_actual = CtrDatos1.ClienteCredito
+        cliente_actual = CtrDatos1.Cliente
     End Sub
 
     Private Sub CtrDatos1_Busqueda_Permitida() Handles CtrDatos1.Busqueda_Permitida

@@ -116,13 +116,13 @@ Partial Public Class frmFacturasE
         'agregamos control al formulario flotante
         frm1.Controls.Add(btn1)
 
-        'Agregamos el formulario al MDI
-        Me.ParentForm.Controls.Add(frm1)
+        'Agregamos el formulario a la ventana principal
+        Me.Controls.Add(frm1)
 
         'ubicamos el label sobre el afilado detectado
         Dim locX As Integer = locacion.X, locY As Integer = locacion.Y
-        ' These coordinates are in the parent form's client space, since frm1 is added there.
-        frm1.Location = New Point(locX, locY)
+        ' The screen coordinates are turned into this window's client space, since frm1 is added here.
+        frm1.Location = Me.PointToClient(New Point(locX, locY))
 
         'mostramos 
         frm1.Show()

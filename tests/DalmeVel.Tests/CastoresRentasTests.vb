@@ -22,6 +22,12 @@ Public Class CastoresRentasTests
         Application.DoEvents()
     End Sub
 
+    ''' <summary>A control's event raised as the user's click raises it (its protected On... method).</summary>
+    Private Shared Sub Evento(ByVal control As Control, ByVal metodo As String, ByVal args As EventArgs)
+        control.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {args})
+        Application.DoEvents()
+    End Sub
+
     ''' <summary>A cell typed in as the user does: edit, text, leave.</summary>
     Private Shared Sub Capturar(ByVal grid As DataGridView, ByVal fila As Integer, ByVal columna As String, ByVal texto As String)
         grid.CurrentCell = grid.Rows(fila).Cells(columna)
@@ -266,6 +272,7 @@ Public Class CastoresRentasTests
             Assert.Equal(11600D, CDec(enc("Total")))
             Assert.Equal(10000D, Math.Round(CDec(enc("Subtotal")), 2))
             Assert.Equal({"Renta de mayo", "EFECTIVO", "PR-123"}, {CStr(enc("Observaciones")), CStr(enc("TipoPago")), CStr(enc("Predial"))})
+            Assert.Equal(1002, CInt(enc("ClienteUnico")))
             Dim det = Filas("FacturaDet", "RFCEmpresa = 'XEE010101EE5' AND LetraFolio = 'A' AND Factura = 106").Single()
             Assert.Equal({"RENTA LOCAL 3 MAYO", "3", "999"}, {CStr(det("Descripcion")), CStr(det("Unidad")), CStr(CInt(det("Transaccion")))})
             Assert.Empty(Filas("FacturaCredito", ""))
@@ -290,6 +297,22 @@ Public Class CastoresRentasTests
             Dim linea As DataRow = v.Datos.Rows.Cast(Of DataRow)().Single()
             Assert.Equal({"106", "IRC950505XY2", "1002", "RENTA LOCAL 3 MAYO"}, {CStr(linea("NoFactura")), CStr(linea("RFCCliente")), CStr(linea("lngCliente")), CStr(linea("DetDescripcion"))})
             v.Close()
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Rentas_ClicEnFecha_ElCalendarioCambiaLaFechaDeLaLinea()
+        Dim f = NuevaRentas()
+        Try
+            Dim columna = f.dgrentas.Columns("colFecha_Rentas").Index
+            Evento(f.dgrentas, "OnCellContentClick", New DataGridViewCellEventArgs(columna, 0))
+            Dim calendario = f.Controls.OfType(Of Form)().Single().Controls.OfType(Of MonthCalendar)().Single()
+            calendario.SetDate(#5/15/2024#)
+            Evento(calendario, "OnDateSelected", New DateRangeEventArgs(#5/15/2024#, #5/15/2024#))
+            Assert.Equal("2024-05-15", f.dgrentas.Rows(0).Cells(columna).Value)
+            Assert.Empty(f.Controls.OfType(Of Form)())
         Finally
             f.Close()
         End Try
