@@ -61,6 +61,10 @@ Public Class usrColectas
 
             Nombre_Servidores = Variables.wsService.ObtenerServidores
             Variables.strEstacion_Desglosecolecta = CType(cboEstacionesColectas.SelectedValue, String)
+            Variables.Noes = Variables.strEstacion_Desglosecolecta
+            Me.Ip = ""
+            Me.Contrasena = ""
+            Me.UserName = ""
 
             For Each objFilas As DalmeVel.wsSD.Servidor In Nombre_Servidores
                 ' The station code is rewritten before it is matched against server names. 410 and

@@ -11,13 +11,13 @@ Public Class ColectasTests
 
     Private Shared ReadOnly Dia As New Date(2024, 3, 15)
 
-    ''' <summary>The main window of ADMIN on the Colectas page, station 578, the day, a turn, "Efectivo" pressed.</summary>
-    Private Shared Function Abrir(ByVal turno As String) As DalmeVel.frmFacturasE
+    ''' <summary>The main window of ADMIN on the Colectas page, a station (578), the day, a turn, "Efectivo" pressed.</summary>
+    Private Shared Function Abrir(ByVal turno As String, Optional ByVal estacion As String = "578") As DalmeVel.frmFacturasE
         Dim f = Entorno.Principal("ADMIN")
         CType(Entorno.Boton(f.MenuD, "Colectas"), IButtonControl).PerformClick()
         Application.DoEvents()
         With f.UsrColectas1
-            .cboEstacionesColectas.SelectedValue = "578"
+            .cboEstacionesColectas.SelectedValue = estacion
             .dtFecha.Value = Dia
             .cboTurno.SelectedItem = turno
         End With
@@ -104,6 +104,30 @@ Public Class ColectasTests
             Assert.Null(dg.DataSource)
             Assert.Equal("Folios Liquidación:  (No hay folios liquidados) ", f.UsrColectas1.lblFolios.Text)
             Assert.Empty(Entorno.Mensajes)
+        Finally
+            Cerrar(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Efectivo_577AbiertaPrimero_MuestraSusFolios()
+        ' No Polizas nor Fac Creditos page has set Noes yet.
+        DalmeVel.Variables.Noes = ""
+        Dim f = Abrir("TURNO 1", "577")
+        Try
+            Assert.Equal("Folios Liquidación:  (21) ", f.UsrColectas1.lblFolios.Text)
+        Finally
+            Cerrar(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Efectivo_EstacionSinServidorTrasOtra_NoMuestraFolios()
+        Dim f = Abrir("TURNO 1")
+        Try
+            f.UsrColectas1.cboEstacionesColectas.SelectedValue = "640"
+            Entorno.Pulsar(f, "Efectivo")
+            Assert.Equal("Folios Liquidación: ", f.UsrColectas1.lblFolios.Text)
         Finally
             Cerrar(f)
         End Try
