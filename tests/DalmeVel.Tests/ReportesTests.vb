@@ -5,7 +5,8 @@ Imports RG.Reports
 
 ''' <summary>
 ''' The Reportes page: each button opens its report dialog, which asks the stand-in server and
-''' opens the report viewer with the rows. Invoices, notes and consumed vouchers are put in the
+''' opens the report viewer with the rows. The Listado de Facturas lists the seed of facturas.xml
+''' (station 577, March 2024, serie C); notes, consumed vouchers and an invoice are put in the
 ''' other pages' tables (station 612, March 2019, where their seeds have none); the rest is the
 ''' seed of reportes.xml (station 577, March 2024; the voucher balance in 2019).
 ''' </summary>
@@ -103,52 +104,37 @@ Public Class ReportesTests
         final.Value = hasta
     End Sub
 
-    ''' <summary>Invoices of station 612 in March 2019 (and one in April), with their lines.</summary>
-    Private Shared Sub Facturas612()
-        For Each f In {New Object() {301, 1, "EFECTIVO", 1, 116D, #3/4/2019#}, New Object() {302, 2, "EFECTIVO", 5, 232D, #3/10/2019#},
-                       New Object() {303, 3, "CREDITO", 1, 348D, #3/11/2019#}, New Object() {304, 5, "CREDITO", 9, 580D, #3/12/2019#},
-                       New Object() {305, 1, "EFECTIVO", 1, 58D, #4/2/2019#}}
-            Agregar("FacturaEnc", "NoFactura", f(0), "LetraFolio", "R", "NoEstacion", 612, "Tipo", f(1), "TipoPago", f(2), "Estatus", f(3),
-                    "Total", f(4), "Subtotal", f(4) / 1.16D, "MontoIVA", f(4) - f(4) / 1.16D, "FechaEmision", CDate(f(5)).ToString("yyyy-MM-ddTHH:mm:ss"),
-                    "NombreFiscal", "CLIENTE " & f(0), "ClienteUnico", 0, "NoEmpresa", 1, "RFC", "XAXX010101000")
-        Next
-        Agregar("FacturaDet", "Factura", 304, "LetraFolio", "R", "Descripcion", "LAVADO", "Subtotal", 100D, "MontoIVA", 16D, "Total", 116D, "Transaccion", 0D)
-        Agregar("FacturaDet", "Factura", 304, "LetraFolio", "R", "Descripcion", "ACEITE", "Subtotal", 400D, "MontoIVA", 64D, "Total", 464D, "Transaccion", 0D)
-    End Sub
-
 #End Region
 
     <Fact>
     Public Sub ListadoDeFacturas_GenerarPorTipoYGrupoYOtros()
         Dim f = PaginaReportes()
         Try
-            Facturas612()
             EnDialogo(Of frmReporteListadodeFacturas)(f.UsrReportes1.btnListadodeFacturas,
                 Sub(d)
-                    d.cboEstacion.SelectedValue = "612"
-                    Periodo(d.dtFechaInicial, d.dtFechaFinal, #3/1/2019#, #3/31/2019#)
+                    d.cboEstacion.SelectedValue = "577"
+                    Periodo(d.dtFechaInicial, d.dtFechaFinal, #3/1/2024#, #3/31/2024#)
                     d.chkEfectivo.Checked = True
-                    d.chkVales.Checked = True
                     Dim v = Reporte(d)
                     Assert.Equal("qrySIO8EXVT4120_Sel_Rep_Facturas03.rdlc", Archivo(v))
-                    Assert.Equal({"301", "302"}, Columna(v, "Factura"))
-                    Assert.Equal({"Por Cobrar", "Pagada"}, Columna(v, "intEstatus"))
-
-                    d.cboEstatus.SelectedItem = "Pagadas"
-                    Assert.Equal({"302"}, Columna(Reporte(d), "Factura"))
+                    Assert.Equal({"C301"}, v.Datos.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("LetraFolio")) & CStr(r("Factura"))).ToArray())
+                    Assert.Equal({"EFECTIVO"}, Columna(v, "strTipoConsumo"))
+                    Assert.Equal({"Pagada"}, Columna(v, "intEstatus"))
 
                     Entorno.Pulsar(d, "Credito")
-                    d.cboEstatus.SelectedItem = "Todas"
                     d.chkCredito.Checked = True
                     d.chkOtros.Checked = True
                     v = Reporte(d)
-                    Assert.Equal({"303", "304"}, Columna(v, "Factura"))
-                    Assert.Equal({348D, 0D}, Columna(v, "SaldoPendiente").Select(Function(s) CDec(s)).ToArray())
+                    Assert.Equal({"302", "303"}, Columna(v, "Factura"))
+                    Assert.Equal({870D, 0D}, Columna(v, "SaldoPendiente").Select(Function(s) CDec(s)).ToArray())
+
+                    d.cboEstatus.SelectedItem = "Pagadas"
+                    Assert.Equal({"303"}, Columna(Reporte(d), "Factura"))
 
                     v = Reporte(d, "Otros")
                     Assert.Equal("qrySIO8ReporteOTROS.rdlc", Archivo(v))
-                    Assert.Equal({"LAVADO", "ACEITE"}, Columna(v, "PRODUCTO"))
-                    Assert.Equal({"Cancelada", "Cancelada"}, Columna(v, "NOMBRE_ESTATUS"))
+                    Assert.Equal({"C303"}, Columna(v, "LETRA"))
+                    Assert.Equal({"ACEITE MULTIGRADO 1 LT"}, Columna(v, "PRODUCTO"))
                 End Sub)
             Assert.Empty(Entorno.Mensajes)
         Finally
@@ -223,7 +209,8 @@ Public Class ReportesTests
     Public Sub ListadoDeNotas_CondensadoDetalladoYPorDia_TodosLosClientes()
         Dim f = PaginaReportes()
         Try
-            Facturas612()
+            Agregar("FacturaEnc", "NoFactura", 303, "LetraFolio", "R", "NoEstacion", 612, "Tipo", 3, "TipoPago", "CREDITO", "Estatus", 1,
+                    "Total", 348D, "FechaEmision", "2019-03-11T00:00:00", "NombreFiscal", "CLIENTE 303", "ClienteUnico", 0, "NoEmpresa", 1)
             Agregar("FacturaDet", "Factura", 303, "LetraFolio", "R", "Descripcion", "NOTA", "Subtotal", 300D, "MontoIVA", 0D, "Total", 300D, "Transaccion", 73D)
             For Each n In {New Object() {"612", #3/4/2019#, 71, 10, "CLIENTE DIEZ", 1, 3, 100D}, New Object() {"612", #3/4/2019#, 72, 10, "CLIENTE DIEZ", 1, 3, 50D},
                            New Object() {"612", #3/5/2019#, 73, 20, "CLIENTE VEINTE", 2, 6, 300D}, New Object() {"612", #4/1/2019#, 74, 10, "CLIENTE DIEZ", 1, 3, 999D},
