@@ -4,6 +4,14 @@
 ''' </summary>
 Public Class VariablesTests
 
+    ''' <summary>
+    ''' The module's proxies take their URLs from the settings when it is first used: run first,
+    ''' this class would leave them on the settings' port instead of the tests' server.
+    ''' </summary>
+    Public Sub New()
+        Entorno.Iniciar()
+    End Sub
+
     <Fact>
     Public Sub ConvertToDataTable_ArregloDeClaseProxy_UnaColumnaPorPropiedadYUnaFilaPorElemento()
         Dim lista() As DalmeVel.wsCreditos.clsDenominaciones = {
