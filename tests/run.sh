@@ -36,8 +36,10 @@ fi
 PORT="$(python3 -c 'import socket; s=socket.socket(); s.bind(("127.0.0.1", 0)); print(s.getsockname()[1])')"
 sed -i -E "s#127\.0\.0\.1:[0-9]+#127.0.0.1:$PORT#g" "$DLL.config"
 
+# -noappdomain: mono can hang for good unloading the tests' AppDomain (its timer thread aborted
+# mid-sort); tests/DalmeVel.Tests/Entorno.vb then points the runner's domain at the tests' config.
 timeout "${TEST_TIMEOUT:-1800}" \
-    xvfb-run -a mono "$RUNNER" "$DLL" -parallel none "$@" 2>&1 | tee "$LOG"
+    xvfb-run -a mono "$RUNNER" "$DLL" -parallel none -noappdomain "$@" 2>&1 | tee "$LOG"
 rc=${PIPESTATUS[0]}
 
 # "=== TEST EXECUTION SUMMARY ===" then "   DalmeVel.Tests  Total: N, Errors: E, Failed: F, Skipped: S, Time: ..."

@@ -29,6 +29,11 @@ Public Module Entorno
             ' Under mono the first proxy brings in System.Web, whose configuration system then
             ' reads the runner's config instead of the tests' one: the tests' one is put back.
             Dim proxy As New DalmeVel.wsFactura.wsFactura
+            ' tests/run.sh runs them in the runner's AppDomain (-noappdomain: mono can hang
+            ' unloading one), whose config is the runner's: the tests' one, beside their assembly,
+            ' is put in its place.
+            Dim dominio = CType(GetType(AppDomain).GetProperty("SetupInformationNoCopy", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(AppDomain.CurrentDomain), AppDomainSetup)
+            dominio.ConfigurationFile = GetType(Entorno).Assembly.Location & ".config"
             Dim campo As FieldInfo = GetType(ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static)
             campo.SetValue(Nothing, Activator.CreateInstance(GetType(ConfigurationManager).Assembly.GetType("System.Configuration.ClientConfigurationSystem"), True))
             ' tests/run.sh writes a free loopback port into the tests' config (Servidores and the
@@ -39,7 +44,7 @@ Public Module Entorno
                 If valor.StartsWith("http://") Then DalmeVel.My.MySettings.Default(p.Name) = "http://127.0.0.1:" & Puerto & "/" & String.Join("/", valor.Split("/"c).Skip(3))
             Next
             servidor = New Servicios.Servidor
-            servidor.Iniciar(Puerto, IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "datos"))
+            servidor.Iniciar(Puerto, IO.Path.Combine(IO.Path.GetDirectoryName(GetType(Entorno).Assembly.Location), "datos"))
         Else
             Servicios.Datos.Cargar(Servicios.Datos.CarpetaDatos)
         End If
