@@ -39,6 +39,10 @@ Public Class usrColectas
             Dim dtColectas As New DataTable
             Dim intcont As Integer = 3
             Dim a_seguir As Boolean = False
+            ' Mono's grid paints from the column it was scrolled to (its field first_col_index, which
+            ' neither HorizontalScrollingOffset nor FirstDisplayedScrollingColumnIndex moves), so an empty
+            ' result after a sideways scroll would paint columns that are gone. .NET has no such field.
+            GetType(DataGridView).GetField("first_col_index", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)?.SetValue(dgcolectas, 0)
             dgcolectas.DataSource = Nothing
             If cboTurno.Text = "TODOS" Then
                 intTurno = 0

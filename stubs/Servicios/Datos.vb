@@ -49,10 +49,13 @@ Public Module Datos
 
     ''' <summary>
     ''' A column value against a text, trimmed and without regard to case (as the services compare
-    ''' user names and keys).
+    ''' user names and keys); two whole numbers as numbers, so a station "0577" is "577" (as a
+    ''' numeric station column compares).
     ''' </summary>
     Public Function Igual(ByVal valor As Object, ByVal texto As String) As Boolean
         If valor Is Nothing OrElse IsDBNull(valor) Then Return texto Is Nothing
+        Dim a, b As Long
+        If Long.TryParse(CStr(valor), a) AndAlso Long.TryParse(texto, b) Then Return a = b
         Return String.Equals(CStr(valor).Trim, If(texto, "").Trim, StringComparison.OrdinalIgnoreCase)
     End Function
 

@@ -133,6 +133,33 @@ Public Class ColectasTests
         End Try
     End Sub
 
+    ''' <summary>578 listed, its grid scrolled sideways with the arrow, then an empty listing (640): the page stays up.</summary>
+    <Fact>
+    Public Sub Efectivo_VacioTrasDesplazarLaRejilla_SiguePintando()
+        Dim f = Abrir("TURNO 1")
+        Dim errores As New List(Of Exception)
+        Dim manejador As Threading.ThreadExceptionEventHandler = Sub(s, e) errores.Add(e.Exception)
+        AddHandler Application.ThreadException, manejador
+        Try
+            Dim dg = f.UsrColectas1.dgcolectas
+            Dim barra = CType(GetType(DataGridView).GetProperty("HorizontalScrollBar", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dg), ScrollBar)
+            Dim flecha As New MouseEventArgs(MouseButtons.Left, 1, barra.Width - 5, barra.Height \ 2, 0)
+            GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(barra, {flecha})
+            GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(barra, {flecha})
+            Assert.NotEqual(0, dg.HorizontalScrollingOffset)
+
+            f.UsrColectas1.cboEstacionesColectas.SelectedValue = "640"
+            Entorno.Pulsar(f, "Efectivo")
+            dg.Refresh()
+            Application.DoEvents()
+            Assert.Empty(errores)
+            Assert.Null(dg.DataSource)
+        Finally
+            RemoveHandler Application.ThreadException, manejador
+            Cerrar(f)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Desglose_NuevoSeGuardaEImprime()
         Dim f = Abrir("TURNO 1")
@@ -340,6 +367,24 @@ Public Class ColectasTests
             Entorno.Pulsar(f, "Efectivo")
             Assert.Equal("0.01", Celda(f, "ROSA MENDEZ", "Colecta_0600_0929").Value)
             Assert.Equal("50", Celda(f, "ROSA MENDEZ", "TPV").Value)
+            Assert.Empty(Entorno.Mensajes)
+        Finally
+            Cerrar(f)
+        End Try
+    End Sub
+
+    ''' <summary>577 (saved as "0577"): the missing attendant is stored once and its grid shows it at 0.01, also after a second click.</summary>
+    <Fact>
+    Public Sub ObtenerDespachadores_577_FaltanteUnaVezEnSuRejilla()
+        Dim f = Abrir("TURNO 1", "577")
+        Try
+            f.UsrColectas1.btnDespachadores.PerformClick()
+            Entorno.Pulsar(f, "Efectivo")
+            Assert.Equal("0.01", Celda(f, "JORGE SANCHEZ", "Colecta_0600_0929").Value)
+            f.UsrColectas1.btnDespachadores.PerformClick()
+            Entorno.Pulsar(f, "Efectivo")
+            Assert.Single(Tabla("Colectas", "strDespachador = 'JORGE SANCHEZ'"))
+            Assert.Equal("0.01", Celda(f, "JORGE SANCHEZ", "Colecta_0600_0929").Value)
             Assert.Empty(Entorno.Mensajes)
         Finally
             Cerrar(f)
