@@ -380,7 +380,7 @@ Module Variables
 
         Dim intelecturas As Integer = 0
 
-        Dim bolError As Boolean = True
+        Dim bolError As Boolean = False
         ' Service errors are shown in a message box and swallowed, so the caller never receives an
         ' exception from this call.
         Try
