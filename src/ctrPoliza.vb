@@ -473,7 +473,7 @@ Public Class ctrPoliza
 
         If IsNumeric(CatalogoTipoCuenta) = False And CatalogoTipoCuenta <> "" Then
             MsgBox("Numero de cuenta invalido")
-        Else
+        ElseIf CatalogoTipoCuenta <> "" Then
             BuscaCuentas(CatalogoTipoCuenta)
         End If
 
@@ -501,7 +501,7 @@ Public Class ctrPoliza
                     txtHaber.Focus()
                     Exit Sub
                 End If
-                If txtHaber.Text < 0 And txtDebe.Text < 0 Then
+                If txtHaber.Text < 0 Or txtDebe.Text < 0 Then
                     MsgBox("No pueden ser negatos el Haber y/o Debe!")
                     txtHaber.Focus()
                     Exit Sub
@@ -606,7 +606,7 @@ Public Class ctrPoliza
         Try
             procesar()
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
     Public Sub Calendario()
