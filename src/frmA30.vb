@@ -104,26 +104,30 @@ Public Class frmA30
         End If
         ' The third argument narrows the query to the typed policy, where limpiar passes "" to
         ' list the whole day.
-        ventasA30 = wsCre.qrySIO8_VentasA30_APP(cboEstaciones.SelectedValue, dtFecha.Text, txtPoliza.Text)
-        For Each item In ventasA30
-            blnAgrego = True
-            StrEstatus = item.intEstatus
-            If StrEstatus = "1" Then
-                StrEstatus = "ACTIVO"
-                MsgBox("Poliza ya registrada:" + item.Poliza + vbLf + "Estación:" + item.Estacion + vbLf + "Fecha" + item.FechaVenta + vbLf + "Estatus:" + StrEstatus)
-            End If
+        Try
+            ventasA30 = wsCre.qrySIO8_VentasA30_APP(cboEstaciones.SelectedValue, dtFecha.Text, txtPoliza.Text)
+            For Each item In ventasA30
+                blnAgrego = True
+                StrEstatus = item.intEstatus
+                If StrEstatus = "1" Then
+                    StrEstatus = "ACTIVO"
+                    MsgBox("Poliza ya registrada:" + item.Poliza + vbLf + "Estación:" + item.Estacion + vbLf + "Fecha" + item.FechaVenta + vbLf + "Estatus:" + StrEstatus)
+                End If
 
-            If StrEstatus = "0" Then
-                StrEstatus = "CANCELADO"
-                MsgBox("Poliza ya registrada:" + item.Poliza + vbLf + "Estación:" + item.Estacion + vbLf + "Fecha:" + item.FechaVenta + vbLf + "Estatus:" + StrEstatus + vbLf + "MaquinaCancelo:" + item.MaquinaCancelo + vbLf + "FechaCancelación:" + item.FechaCancelacion)
-            End If
+                If StrEstatus = "0" Then
+                    StrEstatus = "CANCELADO"
+                    MsgBox("Poliza ya registrada:" + item.Poliza + vbLf + "Estación:" + item.Estacion + vbLf + "Fecha:" + item.FechaVenta + vbLf + "Estatus:" + StrEstatus + vbLf + "MaquinaCancelo:" + item.MaquinaCancelo + vbLf + "FechaCancelación:" + item.FechaCancelacion)
+                End If
 
-        Next
-        ' Any returned record blocks the add, including a cancelled one ("0"); a status other than
-        ' "1" or "0" shows no message but still blocks.
-        If blnAgrego Then Exit Sub
+            Next
+            ' Any returned record blocks the add, including a cancelled one ("0"); a status other than
+            ' "1" or "0" shows no message but still blocks.
+            If blnAgrego Then Exit Sub
 
-        wsCre.qrySIO8_VentasA30_APP_Act(cboEstaciones.SelectedValue, dtFecha.Text, 1, txtTelefono.Text, txtPoliza.Text, 0)
-        Call limpiar(cboEstaciones.SelectedValue, dtFecha.Text)
+            wsCre.qrySIO8_VentasA30_APP_Act(cboEstaciones.SelectedValue, dtFecha.Text, 1, txtTelefono.Text, txtPoliza.Text, 0)
+            Call limpiar(cboEstaciones.SelectedValue, dtFecha.Text)
+        Catch ex As Exception
+            MsgBox(ex.Message.ToString)
+        End Try
     End Sub
 End Class
