@@ -30,7 +30,8 @@ Public Class frmCalendario
         Calendario.Dock = DockStyle.Fill
         Application.DoEvents()
         ' Only the worker's query fills vehiculos; this loop reads whatever it holds when the form
-        ' loads.
+        ' loads, nothing when the query failed.
+        If vehiculos Is Nothing Then Exit Sub
         For Each v As clsPolizasCapturadas In vehiculos
             Me.llenar_fecha(Calendario, 0, 0, 0, v.fecha)
             Application.DoEvents()
