@@ -122,6 +122,7 @@ Public Class frmColecta_Despachador
     Private Sub dgColectas_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles dgColectas.CellContentClick
         Dim int_Fila As Integer = 0
         Dim int_Columna As Integer = 0
+        If Me.dgColectas.CurrentCell Is Nothing OrElse Me.dgColectas.Rows(Me.dgColectas.CurrentCell.RowIndex).IsNewRow Then Exit Sub
         int_Fila = Me.dgColectas.CurrentCell.RowIndex
         int_Columna = Me.dgColectas.CurrentCell.ColumnIndex
 
