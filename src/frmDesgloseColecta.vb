@@ -305,7 +305,7 @@ Public Class frmDesgloseColecta
         For Each gr As DataGridViewRow In dgBilletes.Rows
             ' A blank or non-numeric quantity is reset to "0.00" so that the CDbl calls below do
             ' not throw.
-            If (Not IsNumeric(gr.Cells("Cantidad").Value)) Or (gr.Cells("Cantidad").Value = "") Then
+            If (Not IsNumeric(gr.Cells("Cantidad").Value)) OrElse (gr.Cells("Cantidad").Value = "") Then
                 gr.Cells("Cantidad").Value = "0.00"
             End If
             ' For example, quantity 4 at denomination 200 gives Total "800.00".
@@ -322,7 +322,7 @@ Public Class frmDesgloseColecta
         lblsumamorralla.Text = "0.00"
 
         For Each gr As DataGridViewRow In dgMonedas.Rows
-            If (Not IsNumeric(gr.Cells("Cantidad").Value)) Or (gr.Cells("Cantidad").Value = "") Then
+            If (Not IsNumeric(gr.Cells("Cantidad").Value)) OrElse (gr.Cells("Cantidad").Value = "") Then
                 gr.Cells("Cantidad").Value = "0.00"
             End If
             gr.Cells("Total").Value = FormatNumber(CDbl(gr.Cells("Cantidad").Value) * CDbl(gr.Cells("Denominacion").Value), 2)
