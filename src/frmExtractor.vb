@@ -57,6 +57,7 @@ Public Class frmExtractor
             ' Counts invoices, not files. Each invoice writes a PDF and an XML, and the completion
             ' message reports this count.
             Contador = 0
+            conerror = 0
             RFC_cliente = txtRFC.Text
 
             ' RunWorkerAsync throws while the worker is busy. The button stays disabled until
