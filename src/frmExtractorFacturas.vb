@@ -10,6 +10,12 @@ Public Class frmExtractorFacturas
     Dim Contador As Integer = 0
     Dim conerror As Integer = 0
     Dim RFC As String = ""
+    Dim FiltroRFC As String = ""
+    Dim FiltroSerie As String = ""
+    Dim FiltroFolioInicial As String = ""
+    Dim FiltroFolioFinal As String = ""
+    Dim FiltroFechaInicial As String = ""
+    Dim FiltroFechaFinal As String = ""
 
     Private Sub btnExtraer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExtraer.Click
 
@@ -39,6 +45,11 @@ Public Class frmExtractorFacturas
             txtFolioFinal.Text = "9999999"
         End If
 
+        If Not IsNumeric(txtFolioInicial.Text) Or Not IsNumeric(txtFolioFinal.Text) Then
+            MsgBox("Los folios deben ser numericos")
+            Exit Sub
+        End If
+
         If CDbl(txtFolioFinal.Text) < CDbl(txtFolioInicial.Text) Then
             MsgBox("El Folio Final no puede ser menor al Folio Inicial")
             Exit Sub
@@ -47,6 +58,12 @@ Public Class frmExtractorFacturas
         ' DoWork and the download functions read RFC and ARCHIVOS, not the combo boxes.
         RFC = cboRFCEmisor.Text
         ARCHIVOS = cboArchivos.Text
+        FiltroRFC = txtRFC.Text
+        FiltroSerie = txtSerie.Text
+        FiltroFolioInicial = txtFolioInicial.Text
+        FiltroFolioFinal = txtFolioFinal.Text
+        FiltroFechaInicial = dtFechainicial.Value.ToString("yyyy-MM-dd")
+        FiltroFechaFinal = dtFechaFinal.Value.ToString("yyyy-MM-dd")
         lblMensaje.Text = "Procesando... espere un momento!!"
         ProgressBar1.Visible = True
         ' Hiding the button keeps a second click from calling RunWorkerAsync while the worker is
@@ -106,10 +123,10 @@ Public Class frmExtractorFacturas
         ' and phases and sets conerror.
         Try
 
-            Dim FacturasCFD() As wsDallavio.ExtraerFacturas = wsEcn.ExtraerFacturas_CFD(txtRFC.Text, txtSerie.Text, CInt(txtFolioInicial.Text), CInt(txtFolioFinal.Text), dtFechainicial.Value.ToString("yyyy-MM-dd"), dtFechaFinal.Value.ToString("yyyy-MM-dd"))
+            Dim FacturasCFD() As wsDallavio.ExtraerFacturas = wsEcn.ExtraerFacturas_CFD(FiltroRFC, FiltroSerie, CInt(FiltroFolioInicial), CInt(FiltroFolioFinal), FiltroFechaInicial, FiltroFechaFinal)
 
-            ' This count is replaced by the CFDI count in the next phase, and Contador keeps
-            ' counting across all three phases without being reset.
+            ' This count is replaced by the CFDI count in the next phase, and Contador is
+            ' reset to zero when the CFDI phase starts.
             Total_Facturas_Konesh = FacturasCFD.Length
             Call Hilo.ReportProgress(10)
             For Each AF In FacturasCFD
@@ -129,8 +146,9 @@ Public Class frmExtractorFacturas
             Next
 
             MsgBox("Fin de CFD!")
+            Contador = 0
 
-            Dim Facturas() As wsDallavio.ExtraerFacturas = wsEcn.ExtraerFacturas_V2(txtRFC.Text, txtSerie.Text, CInt(txtFolioInicial.Text), CInt(txtFolioFinal.Text), dtFechainicial.Value.ToString("yyyy-MM-dd"), dtFechaFinal.Value.ToString("yyyy-MM-dd"), RFC)
+            Dim Facturas() As wsDallavio.ExtraerFacturas = wsEcn.ExtraerFacturas_V2(FiltroRFC, FiltroSerie, CInt(FiltroFolioInicial), CInt(FiltroFolioFinal), FiltroFechaInicial, FiltroFechaFinal, RFC)
 
             Total_Facturas_Konesh = Facturas.Length
             Call Hilo.ReportProgress(20)
@@ -148,7 +166,7 @@ Public Class frmExtractorFacturas
                 Call Hilo.ReportProgress(20)
             Next
 
-            Dim Facturas_SIO8() As wsDallavio.ExtraerFacturasSIO8 = wsEcn.ExtraerFacturasSIO8_V2(txtRFC.Text, txtSerie.Text, CInt(txtFolioInicial.Text), CInt(txtFolioFinal.Text), dtFechainicial.Value.ToString("yyyy-MM-dd"), dtFechaFinal.Value.ToString("yyyy-MM-dd"), RFC)
+            Dim Facturas_SIO8() As wsDallavio.ExtraerFacturasSIO8 = wsEcn.ExtraerFacturasSIO8_V2(FiltroRFC, FiltroSerie, CInt(FiltroFolioInicial), CInt(FiltroFolioFinal), FiltroFechaInicial, FiltroFechaFinal, RFC)
 
             Total_Facturas_SIO8 = Facturas_SIO8.Length
             Call Hilo.ReportProgress(30)
