@@ -17,7 +17,7 @@ Partial Public Class frmFacturasE
                 '' Lectura de Datos Generales
                 PathReportes = Funciones.LeerXML(Application.StartupPath & "\DalmeVelConfig.xml", "/Configuracion/Paths/PathReportes")
             Catch ex As Exception
-
+                MsgBox(ex.Message)
             End Try
         Else
             ' This must run before the read below, because the file does not exist yet at this
