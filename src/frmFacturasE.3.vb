@@ -38,6 +38,7 @@ Partial Public Class frmFacturasE
             wsEcn.Timeout = 10 * 60000
             wsReport.Timeout = 10 * 60000
             wsSDD1.Timeout = 10 * 60000
+            wsVale.Timeout = 10 * 60000
 
 
         End If
@@ -80,15 +81,15 @@ Partial Public Class frmFacturasE
         ' "2.3.4" is approved, and "2.2.9" against "2.3.0" is rejected.
         Dim VersionAprovada As Boolean = False
 
-        If VersionCompilacion_(0) = Version(0) Then
-            If VersionCompilacion_(1) = Version(1) Then
-                If VersionCompilacion_(2) >= Version(2) Then
+        If CInt(VersionCompilacion_(0)) = CInt(Version(0)) Then
+            If CInt(VersionCompilacion_(1)) = CInt(Version(1)) Then
+                If CInt(VersionCompilacion_(2)) >= CInt(Version(2)) Then
                     VersionAprovada = True
                 End If
-            ElseIf VersionCompilacion_(1) > Version(1) Then
+            ElseIf CInt(VersionCompilacion_(1)) > CInt(Version(1)) Then
                 VersionAprovada = True
             End If
-        ElseIf VersionCompilacion_(0) > Version(0) Then
+        ElseIf CInt(VersionCompilacion_(0)) > CInt(Version(0)) Then
             VersionAprovada = True
         End If
 
