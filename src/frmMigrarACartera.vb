@@ -11,13 +11,14 @@ Public Class frmMigrarACartera
         End If
 
 
-        If Not IsNumeric(txtFactura.Text) Then
+        Dim factura As Integer
+        If Not Integer.TryParse(txtFactura.Text, factura) Then
             MsgBox("Numero de factura, invalido!")
             Exit Sub
         End If
 
-        ' IsNumeric accepts decimals, which CInt rounds, so 12.5 becomes 12.
-        mensaje = Variables.wsCre.qrySIO8_Transmitir_Marino(txtLetraFolio.Text, CInt(txtFactura.Text), chkEfectivo.CheckState)
+        ' Only whole numbers within the integer range are accepted as invoice numbers.
+        mensaje = Variables.wsCre.qrySIO8_Transmitir_Marino(txtLetraFolio.Text, factura, chkEfectivo.CheckState)
         MsgBox(mensaje)
     End Sub
 
