@@ -9,6 +9,7 @@ Public Class frmReporteComisionVales
     Private _TipoBusqueda As Integer
     Private _TextoVentanaBusqueda As String
     Private dtVentanaBusqueda As DataTable
+    Private _BusquedaPendiente As Boolean
     Private RFCCliente As String
 
 #Region "Principal"
@@ -192,8 +193,8 @@ Public Class frmReporteComisionVales
 #Region "Buscar"
 
     ''' <summary>
-    ''' This runs on a worker thread and hands its result over through dtVentanaBusqueda. Errors are
-    ''' swallowed, so a failed query leaves the previous table in place.
+    ''' This runs on a worker thread and hands its result over through dtVentanaBusqueda. On an error
+    ''' the table is emptied and the error is passed on to RunWorkerCompleted.
     ''' </summary>
     Private Sub BackVentanaBusqueda_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackVentanaBusqueda.DoWork
         Try
@@ -206,13 +207,15 @@ Public Class frmReporteComisionVales
                 Case 2
             End Select
         Catch ex As Exception
-
+            If dtVentanaBusqueda IsNot Nothing Then dtVentanaBusqueda = dtVentanaBusqueda.Clone()
+            Throw
         End Try
 
     End Sub
 
     Private Sub BackVentanaBusqueda_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackVentanaBusqueda.RunWorkerCompleted
         Try
+            If e.Error IsNot Nothing Then MessageBox.Show("Error: " & e.Error.Message)
             VentanaBusqueda.Datos = dtVentanaBusqueda
         Catch ex As Exception
 
@@ -220,15 +223,24 @@ Public Class frmReporteComisionVales
         ' This is outside the Try so the loading state always ends, even if assigning the data
         ' fails.
         VentanaBusqueda.Cargando = False
+        If _BusquedaPendiente Then
+            _BusquedaPendiente = False
+            If Not VentanaBusqueda.IsDisposed Then
+                VentanaBusqueda.Cargando = True
+                BackVentanaBusqueda.RunWorkerAsync()
+            End If
+        End If
     End Sub
 
     Private Sub VentanaBusqueda_Buscar(Filtro As String, TipoBusqueda As Integer) Handles VentanaBusqueda.Buscar
         _TextoVentanaBusqueda = Filtro
-        ' While a search is running, a new request only updates the filter text and no second run
-        ' starts.
+        ' While a search is running, a new request updates the filter text and marks it, so the
+        ' search runs again once the current one ends.
         If Not BackVentanaBusqueda.IsBusy Then
             VentanaBusqueda.Cargando = True
             BackVentanaBusqueda.RunWorkerAsync()
+        Else
+            _BusquedaPendiente = True
         End If
     End Sub
 
@@ -255,14 +267,19 @@ Public Class frmReporteComisionVales
                     Case 1
                         ' Valor holds the RFC column, which is looked up again to get the
                         ' customer's name.
-                        dt = Busqueda.BuscarClienteEfectivo(VentanaBusqueda.Valor).dt
-                        RefreshCampos(_TipoBusqueda, txtNoCliente, txtNombreCliente, dt)
+                        Dim resp As Busqueda = Busqueda.BuscarClienteEfectivo(VentanaBusqueda.Valor)
+                        dt = resp.dt
+                        ' A failed lookup clears both boxes and says why, as Enter does.
+                        If resp.Mensaje <> "" Then MessageBox.Show(resp.Mensaje, "Atención", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        RefreshCampos(If(resp.Mensaje = "", _TipoBusqueda, 99), txtNoCliente, txtNombreCliente, dt)
                     Case 2
 
                 End Select
             End If
         Catch ex As Exception
-
+            MessageBox.Show("Error: " & ex.Message)
+        Finally
+            VentanaBusqueda.Dispose()
         End Try
 
     End Sub
