@@ -60,6 +60,11 @@ Public Class frmTraslado
         lblMontoLIQ3.Text = "0.00"
         lblMontoLIQ4.Text = "0.00"
 
+        lblMontoLIQACT1.Text = "0.00"
+        lblMontoLIQACT2.Text = "0.00"
+        lblMontoLIQACT3.Text = "0.00"
+        lblMontoLIQACT4.Text = "0.00"
+
         lblRemisionT1.Text = "-"
         lblRemisionT2.Text = "-"
         lblRemisionT3.Text = "-"
@@ -177,17 +182,18 @@ Public Class frmTraslado
 
 
         Nombre_Servidores = wsService.ObtenerServidores()
+        Dim strEstacionServidor As String = strEstacion_Desglosecolecta
         For Each Servidor In Nombre_Servidores
-            ' This rewrites the shared station value itself, not a copy. The later
-            ' Reporte_Traslado call therefore receives the rewritten code. Because 3583 becomes
+            ' This rewrites a local copy of the station value, so the shared value and the later
+            ' Reporte_Traslado call keep the original code. Because 3583 becomes
             ' 35831 on the first pass, later passes do not append the 1 again.
-            If strEstacion_Desglosecolecta = "410" Or strEstacion_Desglosecolecta = "577" Then strEstacion_Desglosecolecta = "0" & Noes
+            If strEstacionServidor = "410" Or strEstacionServidor = "577" Then strEstacionServidor = "0" & Noes
 
-            If strEstacion_Desglosecolecta = "3583" Then strEstacion_Desglosecolecta = strEstacion_Desglosecolecta & "1"
+            If strEstacionServidor = "3583" Then strEstacionServidor = strEstacionServidor & "1"
             ' The match ignores case and needs the ES prefix. If several servers match, the last
             ' one wins. If none match, Ip, Contrasena and UserName keep their previous values,
             ' which start empty.
-            If UCase("ES" & strEstacion_Desglosecolecta) = UCase(Servidor.Estacion) Then
+            If UCase("ES" & strEstacionServidor) = UCase(Servidor.Estacion) Then
 
                 Ip = Servidor.IP
                 Contrasena = Servidor.Password
