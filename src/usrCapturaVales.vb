@@ -15,6 +15,8 @@ Public Class usrCapturaVales
     End Structure
     Private ValeValidando As ValesLeidos
     Private ValidacionActiva As Boolean = False
+    Private ErrorConsumo As Boolean
+    Private ErrorConsulta As Boolean
 
 #Region "Inicio"
     ''' <summary>
@@ -85,11 +87,11 @@ Public Class usrCapturaVales
 
 #Region "Actualizar"
     Public Sub ConsumirVales_nueva_version()
-        ' Consuming is refused while any control is still Pendiente, so the totals match the
-        ' validated vouchers.
+        ' Consuming is refused while any control is still Pendiente or Validando, so the totals
+        ' match the validated vouchers.
         If FlowLayoutPanel1.Controls.Count > 0 Then
             For Each ctr As ctrVale In FlowLayoutPanel1.Controls
-                If ctr.Estatus = ctrVale.EstatusControl.Pendiente Then
+                If ctr.Estatus = ctrVale.EstatusControl.Pendiente Or ctr.Estatus = ctrVale.EstatusControl.Validando Then
                     RaiseEvent Mensaje("Por Favor espere a que se validen todos los vales")
                     Exit Sub
                 End If
@@ -100,8 +102,8 @@ Public Class usrCapturaVales
             frmW.Texto = "Consumiendo..."
             bwDevenga.RunWorkerAsync()
             ' ShowDialog blocks until bwDevenga's completion closes the wait form. The message is
-            ' raised only on an OK result.
-            If frmW.ShowDialog = DialogResult.OK Then
+            ' raised only on an OK result without a consumption error.
+            If frmW.ShowDialog = DialogResult.OK AndAlso Not ErrorConsumo Then
                 RaiseEvent Mensaje("Proceso Completo!!!")
             End If
         Else
@@ -129,10 +131,11 @@ Public Class usrCapturaVales
                 monto_vales += info.intValor
                 Variables.dtBajaVales.Rows.Add(row)
             Next
-            ' Any exception is ignored. Rows already added stay in the table, and the counters
-            ' keep their partial totals.
+            ' An exception while filling is reported (a failed query has reported its own). Rows
+            ' already added stay in the table, and the counters keep their partial totals.
             lblMonto.Text = FormatNumber(monto_vales, 2)
         Catch ex As Exception
+            If Variables.reporte_baja_vales IsNot Nothing Then RaiseEvent Mensaje(ex.Message)
         End Try
     End Sub
 
@@ -183,7 +186,9 @@ Public Class usrCapturaVales
         If frmW.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' A transmitted entry leaves ConsultaVale False, and txtVale_KeyDown then refuses
             ' every scan for this date.
-            If consulta_poliza_capturada() Then
+            If ErrorConsulta Then
+                ConsultaVale = False
+            ElseIf consulta_poliza_capturada() Then
                 RaiseEvent Mensaje("Ya existe una poliza capturada no puede capturar mas vales en esta fecha")
                 ConsultaVale = False
             Else
@@ -220,7 +225,7 @@ Public Class usrCapturaVales
                 End If
                 ' A voucher already in ListaVales is not added again, but IniciaValidacion below
                 ' still runs for it.
-                If Not ListaVales.Contains(New ValesLeidos() With {.Vale = txtNoVale.Text, .Estatus = 0}) Then
+                If Not ListaVales.Exists(Function(v) v.Vale = txtNoVale.Text) Then
                     ListaVales.Add(New ValesLeidos() With {.Vale = txtNoVale.Text, .Estatus = 0})
                     Dim ctrIngresado As New ctrVale(txtNoVale.Text)
                     ctrIngresado.Estatus = ctrVale.EstatusControl.Pendiente
@@ -270,7 +275,7 @@ Public Class usrCapturaVales
     End Sub
     ''' <summary>
     ''' The two workers alternate. Each completion records the result, marks the next pending
-    ''' control as Validando and starts the other worker, until none are pending.
+    ''' control as Validando and starts the other worker, until none are pending or a call fails.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwConsume1.RunWorkerCompleted
         For Each ctr As ctrVale In FlowLayoutPanel1.Controls
@@ -283,12 +288,17 @@ Public Class usrCapturaVales
                 End If
             End If
         Next
-        For Each val As ValesLeidos In ListaVales
-            If val.Vale = ValeValidando.Vale Then
-                val.Estatus = ValeValidando.Estatus
+        For i As Integer = 0 To ListaVales.Count - 1
+            If ListaVales(i).Vale = ValeValidando.Vale Then
+                ListaVales(i) = ValeValidando
                 Exit For
             End If
         Next
+        If e.Error IsNot Nothing Then
+            RaiseEvent Mensaje(e.Error.Message)
+            ValidacionActiva = False
+            Exit Sub
+        End If
         ValeValidando = New ValesLeidos() With {.Vale = 0}
         For Each ctr As ctrVale In FlowLayoutPanel1.Controls
             If ctr.Estatus = ctrVale.EstatusControl.Pendiente Then
@@ -314,12 +324,17 @@ Public Class usrCapturaVales
                 End If
             End If
         Next
-        For Each val As ValesLeidos In ListaVales
-            If val.Vale = ValeValidando.Vale Then
-                val.Estatus = ValeValidando.Estatus
+        For i As Integer = 0 To ListaVales.Count - 1
+            If ListaVales(i).Vale = ValeValidando.Vale Then
+                ListaVales(i) = ValeValidando
                 Exit For
             End If
         Next
+        If e.Error IsNot Nothing Then
+            RaiseEvent Mensaje(e.Error.Message)
+            ValidacionActiva = False
+            Exit Sub
+        End If
         ValeValidando = New ValesLeidos() With {.Vale = 0}
         For Each ctr As ctrVale In FlowLayoutPanel1.Controls
             If ctr.Estatus = ctrVale.EstatusControl.Pendiente Then
@@ -338,7 +353,9 @@ Public Class usrCapturaVales
         Variables.wsVale.ConsumeVale(NoEstacion, Fecha_Consumo)
     End Sub
     Private Sub bwDevenga_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwDevenga.RunWorkerCompleted
+        ErrorConsumo = e.Error IsNot Nothing
         frmW.Cerrar()
+        If ErrorConsumo Then RaiseEvent Mensaje(e.Error.Message)
     End Sub
     Private Sub bwConsulta_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bwConsulta.DoWork
         ' The period text is the month padded to two digits, then " PI", then the unpadded day.
@@ -347,7 +364,9 @@ Public Class usrCapturaVales
         Variables.reporte_baja_vales = Variables.wsCre.Consulta_BajaVales(NoEstacion, Fecha_Consumo)
     End Sub
     Private Sub bwConsulta_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bwConsulta.RunWorkerCompleted
+        ErrorConsulta = e.Error IsNot Nothing
         frmW.Cerrar()
+        If ErrorConsulta Then RaiseEvent Mensaje(e.Error.Message)
     End Sub
 #End Region
 #End Region
