@@ -406,4 +406,25 @@ Public Class FacCreditosTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub MigrarACartera_NumeroConDecimales_NoTransmiteOtraFactura()
+        Dim f = Pagina(4, "ES0001")
+        Try
+            Assert.Equal("GK-1", New Servicios.wsCreditos().qrySIO8_Factura_Marino(30, 35, 0, "GK", 3001, 1, 35, "RFC", 0.16D, Dia5, 11116.38D, 1778.62D, 12895D, "", "ES0001", "PC", Dia5, 801D, "Nota 801"))
+            Dialogo(Of DalmeVel.frmMigrarACartera)(Sub(d)
+                                                       d.txtLetraFolio.Text = "GK"
+                                                       d.txtFactura.Text = "1.4"
+                                                       d.Button1.PerformClick()
+                                                       d.Close()
+                                                   End Sub)
+            Entorno.Pulsar(f, "Migrar a Cartera")
+            Assert.Equal({"Numero de factura, invalido!"}, Entorno.Mensajes)
+            SyncLock Servicios.Datos.Candado
+                Assert.Equal(0, Servicios.Datos.Tabla("TransmisionesMarino").Rows.Count)
+            End SyncLock
+        Finally
+            Cerrar(f)
+        End Try
+    End Sub
+
 End Class

@@ -36,6 +36,22 @@ Public Class InicioTests
     End Sub
 
     <Fact>
+    Public Sub ArchivoDeConfiguracionDanado_AvisoYElProgramaInicia()
+        IO.File.WriteAllText(Application.StartupPath & "\DalmeVelConfig.xml", "<Configuracion><Paths>")
+        Try
+            Dim f = Entorno.Principal("ADMIN")
+            Try
+                Assert.Single(Entorno.Mensajes)
+                Assert.Equal(9, Menu(f).Length)
+            Finally
+                f.Close()
+            End Try
+        Finally
+            IO.File.Delete(Application.StartupPath & "\DalmeVelConfig.xml")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub UsuarioConUnaPantalla_SoloEsaEstacionYMenu()
         Dim f = Entorno.Principal("SDusuarioA")
         Try
@@ -58,6 +74,26 @@ Public Class InicioTests
         Application.DoEvents()
         Assert.Contains(Entorno.Mensajes, Function(m) m.StartsWith("Usted no cuenta con la version minima requerida"))
         Assert.True(f.IsDisposed OrElse Not f.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub VersionConParteDeDosCifras_SeComparaComoNumero()
+        Entorno.Iniciar()
+        SyncLock Servicios.Datos.Candado
+            Servicios.Datos.Tabla("Configuracion").Select("Clave = 'VersionMinima'")(0)("Valor") = "2017.07.9"
+        End SyncLock
+        ' A newer build: patch 10 against the minimum's 9.
+        Dim f As New DalmeVel.frmFacturasE With {.Usuario = "ADMIN"}
+        f.Label1.Text = "Versión 2017.07.10"
+        Try
+            f.Show()
+            Application.DoEvents()
+            Assert.Empty(Entorno.Mensajes)
+            Assert.True(f.Visible)
+            Assert.Equal(4, f.cboEstacion.Items.Count)
+        Finally
+            f.Close()
+        End Try
     End Sub
 
     <Fact>
