@@ -44,7 +44,8 @@ Public Class ctrCapturaNotas
             mensaje_msgbox("Error", "El precio debe ser dato numerico", txtPrecio)
             Exit Sub
         End If
-        If IsNumeric(txtFolio.Text) = False Then
+        Dim folio As Integer
+        If Integer.TryParse(txtFolio.Text, folio) = False Then
             mensaje_msgbox("Error", "El folio debe ser dato numerico", txtFolio)
             Exit Sub
         End If
@@ -59,7 +60,7 @@ Public Class ctrCapturaNotas
         End If
 
         ' The notes captured here are credit consumption notes: type 3 (CREDITO), document 1.
-        qrySIO8_App_CapturaNotas(cboEstaciones.SelectedValue, dtFecha.Value.Date, cliente.lngCliente, intArea, intDepto, CInt(txtFolio.Text), 1, dtFecha.Value.Date.Add(Now.TimeOfDay), cboProducto.SelectedValue, CDec(txtPrecio.Text), CDec(txtTotal.Text), CInt(Val(txtVehiculo.Text)), txtPlacas.Text, 3)
+        qrySIO8_App_CapturaNotas(cboEstaciones.SelectedValue, dtFecha.Value.Date, cliente.lngCliente, intArea, intDepto, folio, 1, dtFecha.Value.Date.Add(Now.TimeOfDay), cboProducto.SelectedValue, CDec(txtPrecio.Text), CDec(txtTotal.Text), CInt(Val(txtVehiculo.Text)), txtPlacas.Text, 3)
 
         limpiar()
         llena_grid()

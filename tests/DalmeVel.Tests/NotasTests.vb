@@ -162,8 +162,11 @@ Public Class NotasTests
             Cliente(f, "1001")
             c.txtFolio.Text = "A16"
             Entorno.Pulsar(f, "Procesar")
+            ' A fraction would be saved under a rounded folio.
+            c.txtFolio.Text = "16.4"
+            Entorno.Pulsar(f, "Procesar")
 
-            Assert.Equal({"ERROR" & Chr(13) & "Indique el cliente", "ERROR" & Chr(13) & "Cliente No existe", "ERROR" & Chr(13) & "Indique el cliente", "ERROR" & Chr(13) & "El folio debe ser dato numerico"}, Entorno.Mensajes)
+            Assert.Equal({"ERROR" & Chr(13) & "Indique el cliente", "ERROR" & Chr(13) & "Cliente No existe", "ERROR" & Chr(13) & "Indique el cliente", "ERROR" & Chr(13) & "El folio debe ser dato numerico", "ERROR" & Chr(13) & "El folio debe ser dato numerico"}, Entorno.Mensajes)
             SyncLock Servicios.Datos.Candado
                 Assert.Equal(antes, Servicios.Datos.Tabla("NotasCapturadas").Rows.Count)
             End SyncLock
