@@ -51,6 +51,20 @@ Public Class ValesTests
         Assert.Equal("Sumatoria de Montos: " & FormatNumber(monto, 2), f.UsrCapturaVales1.lblMonto.Text)
     End Sub
 
+    ''' <summary>
+    ''' Runs accion with the proxy pointed at a closed port (the service does not answer), then
+    ''' points it back.
+    ''' </summary>
+    Private Shared Sub SinServicio(ByVal proxy As Web.Services.Protocols.SoapHttpClientProtocol, ByVal accion As Action)
+        Dim url As String = proxy.Url
+        proxy.Url = "http://127.0.0.1:1" & New Uri(url).AbsolutePath
+        Try
+            accion()
+        Finally
+            proxy.Url = url
+        End Try
+    End Sub
+
     Private Shared Function EstatusServidor(ByVal vale As String) As String
         SyncLock Servicios.Datos.Candado
             Return CStr(Servicios.Datos.Tabla("Vales").Select("Vale = '" & vale & "'")(0)("Estatus"))
@@ -198,6 +212,95 @@ Public Class ValesTests
             Entorno.Pulsar(f, "Mostrar Devengados")
             Totales(f, 3, 800)
             Assert.Equal(3, f.UsrCapturaVales1.dgResultados.Rows.Count)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Escanear_ValidoDosVeces_UnaSolaTarjetaConSuEstatus()
+        Dim f = Abrir()
+        Try
+            Consultar(f)
+            Escanear(f, Correcto)
+            EsperarValidacion(f)
+            Escanear(f, Correcto)
+            EsperarValidacion(f)
+            Assert.Equal({"Correcto"}, Vales(f).Select(Function(v) v.Label3.Text).ToArray())
+            Assert.Equal(DalmeVel.ctrVale.EstatusControl.Correcto, CType(f.UsrCapturaVales1.ListaVales.Single().Estatus, DalmeVel.ctrVale.EstatusControl))
+            Totales(f, 4, 1300)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Escanear_ServicioSinResponder_AvisaUnaVezYReanudaConOtraLectura()
+        Dim f = Abrir()
+        Try
+            Consultar(f)
+            SinServicio(DalmeVel.Variables.wsVale, Sub()
+                                                      Escanear(f, Correcto)
+                                                      Assert.True(Entorno.Esperar(Function() Entorno.Mensajes.Count > 0))
+                                                      Entorno.Esperar(Function() False, 1)
+                                                  End Sub)
+            ' One notice, no endless retry: the tile waits for the next reading.
+            Assert.Single(Entorno.Mensajes)
+            Assert.Equal(DalmeVel.ctrVale.EstatusControl.Pendiente, Vales(f).Single().Estatus)
+            Assert.Equal("Activo", EstatusServidor(Correcto))
+            Escanear(f, Correcto)
+            EsperarValidacion(f)
+            Assert.Equal({"Correcto"}, Vales(f).Select(Function(v) v.Label3.Text).ToArray())
+            Totales(f, 4, 1300)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Consumir_ValeValidandose_Espera()
+        Dim f = Abrir()
+        Try
+            Consultar(f)
+            Escanear(f, Correcto)
+            Entorno.Pulsar(f, "Consumir")
+            Assert.Equal({"Por Favor espere a que se validen todos los vales"}, Entorno.Mensajes)
+            EsperarValidacion(f)
+            Assert.Equal("Validado", EstatusServidor(Correcto))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Consumir_ServicioSinResponder_SinProcesoCompleto()
+        Dim f = Abrir()
+        Try
+            Consultar(f)
+            Escanear(f, Correcto)
+            EsperarValidacion(f)
+            SinServicio(DalmeVel.Variables.wsVale, Sub() Entorno.Pulsar(f, "Consumir"))
+            Entorno.Esperar(Function() False, 1)
+            Assert.Single(Entorno.Mensajes)
+            Assert.NotEqual("Proceso Completo!!!", Entorno.Mensajes(0))
+            Assert.Equal("Validado", EstatusServidor(Correcto))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Consultar_ServicioSinResponder_RechazaLosVales()
+        Dim f = Abrir()
+        Try
+            SinServicio(DalmeVel.Variables.wsCre, Sub() Consultar(f))
+            Entorno.Esperar(Function() False, 1)
+            ' The failure is told once; scanning waits for a query that answers.
+            Assert.Single(Entorno.Mensajes)
+            Escanear(f, Correcto)
+            Assert.Equal("Primero consulte la fecha en la que quiere agregar estos vales", Entorno.Mensajes(1))
+            Assert.Empty(Vales(f))
+            Totales(f, 0, 0)
         Finally
             f.Close()
         End Try
