@@ -463,6 +463,37 @@ Public Class ColectasTests
         End Try
     End Sub
 
+    ''' <summary>578 listed, then 577 chosen and its sheet made at once: the remission is stored and summarised for 577.</summary>
+    <Fact>
+    Public Sub HojaDeTraslado_577TrasListar578_GuardaEn577()
+        Dim f = Abrir("TURNO 1")
+        Try
+            ' 577's cut 21 is nil, so its difference is nil whichever server answers.
+            SyncLock Servicios.Datos.Candado
+                Servicios.Datos.Tabla("FoliosLiquidacion").Select("intFoliocorte = 21")(0)("dblMonto") = 0D
+            End SyncLock
+            Dim resumen As String = ""
+            AlAbrir(Of DalmeVel.frmTraslado)(
+                Sub(d)
+                    d.chkturno1.Checked = True
+                    d.txtNoRemision.Text = "5601"
+                    Entorno.Pulsar(d, "Traslado")
+                    Entorno.Pulsar(d, "Traslado")
+                    resumen = String.Join("|", d.lblturno1.Text, d.lblRemisionT1.Text, d.lblturno2.Text)
+                    d.Close()
+                End Sub)
+            f.UsrColectas1.cboEstacionesColectas.SelectedValue = "577"
+            f.UsrColectas1.btnHoja.PerformClick()
+            Application.DoEvents()
+
+            Assert.Empty(Entorno.Mensajes)
+            Assert.Equal(577, CInt(Tabla("TrasladosColecta", "NoRemision = '5601'").Single()("strEstacion")))
+            Assert.Equal("1-2024-03-15|5601|", resumen)
+        Finally
+            Cerrar(f)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Resumen_ClicEnElTituloMandaElDiaAlVisor()
         Dim f = Abrir("TURNO 2")
