@@ -377,15 +377,18 @@ Public Class usrColectas
         End If
         Nombre_Servidores = Variables.wsService.ObtenerServidores
         Variables.strEstacion_Desglosecolecta = CType(cboEstacionesColectas.SelectedValue, String)
+        ' The server name is matched on a copy, so the collections below are saved under the
+        ' station's own code.
+        Dim strEstacionServidor As String = Variables.strEstacion_Desglosecolecta
 
         For Each objFilas As DalmeVel.wsSD.Servidor In Nombre_Servidores
-            If Variables.strEstacion_Desglosecolecta = "410" Or Variables.strEstacion_Desglosecolecta = "577" Then
-                Variables.strEstacion_Desglosecolecta = "0" & Variables.Noes
+            If strEstacionServidor = "410" Or strEstacionServidor = "577" Then
+                strEstacionServidor = "0" & Variables.Noes
             End If
-            If Variables.strEstacion_Desglosecolecta = "3583" Then
-                Variables.strEstacion_Desglosecolecta = Variables.strEstacion_Desglosecolecta + "1"
+            If strEstacionServidor = "3583" Then
+                strEstacionServidor = strEstacionServidor + "1"
             End If
-            If UCase("ES" & Variables.strEstacion_Desglosecolecta) = UCase(objFilas.Estacion) Then
+            If UCase("ES" & strEstacionServidor) = UCase(objFilas.Estacion) Then
                 Me.Ip = objFilas.IP
                 Me.Contrasena = objFilas.Password
                 Me.UserName = objFilas.Usuario
