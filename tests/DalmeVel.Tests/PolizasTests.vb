@@ -222,6 +222,20 @@ Public Class PolizasTests
     End Sub
 
     <Fact>
+    Public Sub CapturaManual_CatalogoCerradoSinElegir_NoAvisaNiBorraLaCaptura()
+        Dim f = Polizas(Dia4)
+        Try
+            f.CtrPoliza1.txtReferencia.Text = "FICHA 123"
+            Entorno.AlAbrir(Of DalmeVel.frmCatalogo)(Sub(d) d.Close())
+            f.CtrPoliza1.cmdAyuda.PerformClick()
+            Assert.Equal("FICHA 123", f.CtrPoliza1.txtReferencia.Text)
+            Assert.Empty(Entorno.Mensajes)
+        Finally
+            Cerrar(f)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Guardar_RegistraLaPolizaYAlGuardarDeNuevoLaReemplaza()
         Dim f = Polizas(Dia4)
         Try
@@ -253,10 +267,18 @@ Public Class PolizasTests
             Entorno.Pulsar(f, "Procesar")
             Linea(f, "6", "100", "")
             Entorno.Pulsar(f, "Guardar")
+            ' A negative amount on either side is refused, so the lines cannot bring the poliza to zero.
             Linea(f, "6", "-98142", "")
             Linea(f, "6", "", "-98042")
             Entorno.Pulsar(f, "Guardar")
-            Assert.Equal({"Favor de Procesar antes de Capturar información", "Existe Diferencia entre el Haber y Debe!", "La poliza debe ser mayor que cero (0)!"}, Entorno.Mensajes)
+            ' A saved poliza whose lines are at zero.
+            SyncLock Servicios.Datos.Candado
+                Servicios.Datos.Tabla("Poliza").Rows.Add(577, 2024, "03 PI4", Dia4, 1, "1101-001-0577", 1, "CAJA", "", 0.0, 0.0)
+            End SyncLock
+            Entorno.Pulsar(f, "Procesar")
+            Entorno.Pulsar(f, "Guardar")
+            Assert.Equal({"Favor de Procesar antes de Capturar información", "Existe Diferencia entre el Haber y Debe!", "No pueden ser negatos el Haber y/o Debe!",
+                          "No pueden ser negatos el Haber y/o Debe!", "Existe Diferencia entre el Haber y Debe!", "La poliza debe ser mayor que cero (0)!"}, Entorno.Mensajes)
             Assert.Empty(Encabezado("03 PI4"))
         Finally
             Cerrar(f)
@@ -380,6 +402,24 @@ Public Class PolizasTests
     End Sub
 
     <Fact>
+    Public Sub Calendario_ServicioCaido_AvisaYAbreSinMarcas()
+        Dim f = Polizas(Today)
+        Try
+            Dim marcadas As String() = Nothing
+            Dialogo(Of DalmeVel.frmCalendario)(Sub(d)
+                                                          marcadas = Marcas(d)
+                                                          d.Close()
+                                                      End Sub)
+            Entorno.Detener()
+            Entorno.Pulsar(f, "Calendario")
+            Assert.Empty(marcadas)
+            Assert.Single(Entorno.Mensajes)
+        Finally
+            Cerrar(f)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Depositos_ListaLosDelDiaYCapturaUnoNuevo()
         Dim f = Polizas(Dia4)
         Try
@@ -472,6 +512,30 @@ Public Class PolizasTests
                 Dim r As DataRow = Servicios.Datos.Tabla("VentasA30").Select("Poliza = 'A300000009'").Single()
                 Assert.Equal("577|5599998888|0", r("strEstacion") & "|" & r("Celular") & "|" & r("intEstatus"))
             End SyncLock
+        Finally
+            Cerrar(f)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub A30_ServicioCaidoAlAgregar_AvisaSinQueElErrorEscape()
+        Dim f = Polizas(Dia4, "SDusuarioA")
+        Try
+            Dim escapo As Exception = Nothing
+            Dialogo(Of DalmeVel.frmA30)(Sub(d)
+                                                   Entorno.Detener()
+                                                   d.txtTelefono.Text = "5599998888"
+                                                   d.txtPoliza.Text = "A300000009"
+                                                   Try
+                                                       d.btnAgregar.PerformClick()
+                                                   Catch ex As Exception
+                                                       escapo = ex
+                                                   End Try
+                                                   d.Close()
+                                               End Sub)
+            Entorno.Pulsar(f, "A30")
+            Assert.Null(escapo)
+            Assert.Single(Entorno.Mensajes)
         Finally
             Cerrar(f)
         End Try
