@@ -399,6 +399,55 @@ Public Class ReportesTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The server goes down after a search: the chosen client can't be looked up (the boxes are
+    ''' cleared and the error shown), and a new search shows the error and no rows, not the last ones.
+    ''' </summary>
+    <Fact>
+    Public Sub ComisionDeVales_BusquedaConElServidorCaido_AvisaYNoDejaDatosViejos()
+        Dim f = PaginaReportes()
+        Try
+            Dim falloBuscar As Exception = Nothing
+            Dim filas As Integer = -1
+            AlAbrir(Of RG.Controls.frmBuscar)(
+                Sub(b)
+                    Dim filtro = b.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)()).OfType(Of TextBox)().First()
+                    filtro.Text = "juan"
+                    Entorno.Pulsar(b, "Buscar")
+                    Entorno.Esperar(Function() b.Datos IsNot Nothing AndAlso Not b.Cargando)
+                    Application.DoEvents()
+                    Entorno.Detener()
+                    Entorno.Pulsar(b, "Aceptar")
+                End Sub, Sub(ex) falloBuscar = ex)
+            EnDialogo(Of frmReporteComisionVales)(f.UsrReportes1.btnComisiondeVales,
+                Sub(d)
+                    d.txtNoCliente.Text = "LOPM750505CD2"
+                    Tecla(d.txtNoCliente, Keys.Enter)
+                    Assert.Equal("MARIA LOPEZ PEREZ", d.txtNombreCliente.Text)
+                    d.btnBuscar.PerformClick()
+                    Assert.Equal({"", "Todos"}, {d.txtNoCliente.Text, d.txtNombreCliente.Text})
+                    ' Registered now: the watcher would give it to the first dialog while that one waits.
+                    AlAbrir(Of RG.Controls.frmBuscar)(
+                        Sub(b)
+                            Dim filtro = b.Controls.Cast(Of Control)().SelectMany(Function(c) c.Controls.Cast(Of Control)()).OfType(Of TextBox)().First()
+                            filtro.Text = "maria"
+                            Entorno.Pulsar(b, "Buscar")
+                            Entorno.Esperar(Function() Not b.Cargando)
+                            Application.DoEvents()
+                            filas = If(b.Datos Is Nothing, 0, b.Datos.Rows.Count)
+                        End Sub, Sub(ex) falloBuscar = ex)
+                    d.btnBuscar.PerformClick()
+                End Sub)
+            Assert.Null(falloBuscar)
+            Assert.Equal(0, filas)
+            Assert.Equal(2, Entorno.Mensajes.Count)
+            Assert.All(Entorno.Mensajes, Sub(m) Assert.StartsWith("Error: ", m))
+        Finally
+            f.Close()
+            Entorno.Iniciar()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub CuadreDeNotas_PorTipoConPolizaYDiferenciasDelDia()
         Dim f = PaginaReportes()
