@@ -314,7 +314,7 @@ Partial Public Class ctrFacturacionCreditos
         procesar_filial()
     End Sub
 
-    Private Sub dgTradicionalDesgloce_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgTradicionalFacturas.CellContentClick
+    Private Sub dgTradicionalFacturas_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgTradicionalFacturas.CellContentClick
 
         ' If neither option is checked, tipo_tradicional keeps its previous value. The string is
         ' passed to the service as the query type.
@@ -396,7 +396,7 @@ Partial Public Class ctrFacturacionCreditos
     ''' The handler is shared by the control and two text boxes and checks focus rather than sender.
     ''' Enter looks up a price, adds a row, or moves to the next field with a simulated Tab.
     ''' </summary>
-    Private Sub ctrCapturaNotas_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown, txtOtrosProducto.KeyDown, txtOtrosImporte.KeyDown
+    Private Sub ctrFacturacionCreditos_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown, txtOtrosProducto.KeyDown, txtOtrosImporte.KeyDown
 
         If txtOtrosProducto.Focused = True And e.KeyCode = Keys.Enter Then
             busca_precio()

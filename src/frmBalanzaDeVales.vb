@@ -2,7 +2,7 @@ Public Class frmBalanzaDeVales
 
     Dim frmReporte As New RG.Reports.frmViewer
 
-    Private Sub frmReporteListadodeFacturas_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmBalanzaDeVales_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BarraMenu.QuitarBotones()
         BarraMenu.Titulo = "Balanza Vales"
         BarraMenu.CerrarVisible = True

@@ -7,7 +7,7 @@ Public Class frmCalendario
     Dim vehiculos() As clsPolizasCapturadas
     WithEvents Calendario As UCalendar = New UCalendar
 
-    Private Sub frmCatalogo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmCalendario_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' KeyPreview lets the form see Escape before the focused control.
         If e.KeyCode = Keys.Escape Then
             Me.Close()

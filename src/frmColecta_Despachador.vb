@@ -3,7 +3,7 @@ Public Class frmColecta_Despachador
     Dim folio_corte As Integer = 0
     Dim intTPV As Integer = 0
 
-    Private Sub frmCapturaCombustible_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmColecta_Despachador_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         limpiar()
     End Sub
 
@@ -103,7 +103,7 @@ Public Class frmColecta_Despachador
             End If
         Next
     End Sub
-    Private Sub frmCapturaCombustible_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmColecta_Despachador_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If

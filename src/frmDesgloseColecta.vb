@@ -9,7 +9,7 @@ Public Class frmDesgloseColecta
     Private WithEvents frmReporte As New frmViewer
     Private numero_desgloce As Integer = 0
 
-    Private Sub frmCapturaCombustible_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmDesgloseColecta_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         BarraMenu.QuitarBotones()
@@ -87,7 +87,7 @@ Public Class frmDesgloseColecta
         lblDiferencia.Text = Monto_Desglosecolecta - (CDbl(lblsumabilletes.Text) + CDbl(lblsumamorralla.Text))
     End Sub
 
-    Private Sub frmCapturaCombustible_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmDesgloseColecta_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Close()
             Exit Sub

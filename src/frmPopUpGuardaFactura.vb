@@ -24,7 +24,7 @@ Public Class frmPopUpGuardaFactura
         datFechaConsumo.Value = Now.ToShortDateString
         ' Agregue cualquier inicialización después de la llamada a InitializeComponent().
     End Sub
-    Private Sub frmPopUpDomicilio_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPopUpGuardaFactura_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         With CtrBarraMenus1
             .ColorFondo = RG.Controls.ModGeneral.Fondo.Azul
             .ColorLtras = RG.Controls.ModGeneral.ColorLetras.blanco

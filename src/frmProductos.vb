@@ -11,14 +11,14 @@ Public Class frmProductos
             Case "Limpiar" : limpiar()
         End Select
     End Sub
-    Private Sub frmCatalogo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmProductos_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then Me.Close()
         ' KeyPreview is on, so the form sees Enter first and turns it into Tab to move to the next
         ' field.
         If e.KeyCode = Keys.Enter Then SendKeys.Send("{TAB}")
     End Sub
 
-    Private Sub frmclientes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmProductos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         BarraMenu.QuitarBotones()
         BarraMenu.Titulo = "Productos"
         BarraMenu.CerrarVisible = True

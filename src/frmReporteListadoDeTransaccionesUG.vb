@@ -3,7 +3,7 @@ Public Class frmReporteListadoDeTransaccionesUG
     Dim frmReporte As New frmViewer
     Dim Param As New WSSD1.qrySIO8_ReporteTransacciones_Param
 
-    Private Sub frmReporteListadodeFacturas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmReporteListadoDeTransaccionesUG_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         BarraMenu.QuitarBotones()
         BarraMenu.Titulo = "Transacc UG"
         BarraMenu.CerrarVisible = True

@@ -235,7 +235,7 @@ Public Class frmReporteListadodeFacturas
     Public Sub cerrar()
         Me.Close()
     End Sub
-    Private Sub frmCatalogo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmReporteListadodeFacturas_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             cerrar()
         End If

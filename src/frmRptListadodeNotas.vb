@@ -1,7 +1,7 @@
 Public Class frmRptListadodeNotas
     Private frmReporte As New RG.Reports.frmViewer
 
-    Private Sub frmReporteListadodeFacturas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmRptListadodeNotas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         BarraMenu.QuitarBotones()
         BarraMenu.Titulo = "Listado Notas"
         BarraMenu.CerrarVisible = True
@@ -67,7 +67,7 @@ Public Class frmRptListadodeNotas
         Me.Close()
     End Sub
 
-    Private Sub frmCatalogo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmRptListadodeNotas_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             cerrar()
         End If

@@ -1,7 +1,7 @@
 Public Class frmRptValesDelMes
     Dim frmReporte As New RG.Reports.frmViewer
 
-    Private Sub frmReporteListadodeFacturas_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmRptValesDelMes_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         BarraMenu.QuitarBotones()
         BarraMenu.Titulo = "Vales Mes"
         BarraMenu.CerrarVisible = True
@@ -75,7 +75,7 @@ Public Class frmRptValesDelMes
         Me.Close()
     End Sub
 
-    Private Sub frmCatalogo_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmRptValesDelMes_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             cerrar()
         ElseIf e.KeyCode = Keys.Return Then

@@ -9,7 +9,7 @@ Public Class frmTraslado
     ''' <summary>
     ''' This fires for the child controls too, because KeyPreview is set on the form.
     ''' </summary>
-    Private Sub frmCatalogo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmTraslado_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Close()
         End If

@@ -184,7 +184,7 @@ Public Class usrCapturaVales
         frmW.Texto = "Consultando..."
         bwConsulta.RunWorkerAsync()
         If frmW.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' A transmitted entry leaves ConsultaVale False, and txtVale_KeyDown then refuses
+            ' A transmitted entry leaves ConsultaVale False, and txtNoVale_KeyDown then refuses
             ' every scan for this date.
             If ErrorConsulta Then
                 ConsultaVale = False
@@ -199,7 +199,7 @@ Public Class usrCapturaVales
     End Sub
 #End Region
 
-    Private Sub txtVale_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtNoVale.KeyDown
+    Private Sub txtNoVale_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtNoVale.KeyDown
         If e.KeyCode = Keys.Enter Then
             If Not ConsultaVale Then
                 RaiseEvent Mensaje("Primero consulte la fecha en la que quiere agregar estos vales")

@@ -162,7 +162,7 @@ Public Class usrColectas
         lblFolios.Text = ""
     End Sub
 
-    Private Sub dgResultados_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgcolectas.CellContentClick
+    Private Sub dgcolectas_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgcolectas.CellContentClick
         Dim columnIndex As Integer = 0
         Dim Turno As Integer = 0
         Dim RowIndex As Integer = 0
