@@ -163,9 +163,9 @@ Public Class usrColectas
     End Sub
 
     Private Sub dgcolectas_CellContentClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dgcolectas.CellContentClick
-        Dim columnIndex As Integer = 0
+        Dim fila As Integer = 0
         Dim Turno As Integer = 0
-        Dim RowIndex As Integer = 0
+        Dim columna As Integer = 0
         Dim intexiste As Integer = 0
 
         If cboTurno.Text = "TODOS" Then
@@ -184,28 +184,26 @@ Public Class usrColectas
             Turno = 4
         End If
 
-        ' columnIndex holds the clicked row index and RowIndex the clicked column index. Every
-        ' lookup below uses them that way round.
-        columnIndex = dgcolectas.CurrentCell.RowIndex
-        RowIndex = dgcolectas.CurrentCell.ColumnIndex
+        fila = dgcolectas.CurrentCell.RowIndex
+        columna = dgcolectas.CurrentCell.ColumnIndex
         Variables.Existe_Denominacion = False
 
         Try
-            If dgcolectas.Columns(RowIndex).Name.ToString = "TOTAL" Then
+            If dgcolectas.Columns(columna).Name.ToString = "TOTAL" Then
                 Exit Sub
             End If
             ' Columns 0 to 2 open nothing.
-            If RowIndex <= 2 Then
+            If columna <= 2 Then
                 Exit Sub
             End If
 
             ' A cell in the TOTAL row opens the amount breakdown for that column. A zero amount
             ' opens nothing.
-            If dgcolectas.Rows(columnIndex).Cells("Despachador").Value.ToString = "TOTAL" Then
-                Variables.strHorario_DesgloceColecta = dgcolectas.Columns(RowIndex).Name.ToString
+            If dgcolectas.Rows(fila).Cells("Despachador").Value.ToString = "TOTAL" Then
+                Variables.strHorario_DesgloceColecta = dgcolectas.Columns(columna).Name.ToString
                 Variables.fecha_Desglosecolecta = dtFecha.Value
                 Variables.strEstacion_Desglosecolecta = CType(cboEstacionesColectas.SelectedValue, String)
-                Variables.Monto_Desglosecolecta = CDec(dgcolectas.Rows(columnIndex).Cells(dgcolectas.Columns(RowIndex).Name.ToString).Value.ToString)
+                Variables.Monto_Desglosecolecta = CDec(dgcolectas.Rows(fila).Cells(dgcolectas.Columns(columna).Name.ToString).Value.ToString)
                 If Variables.Monto_Desglosecolecta = 0 Then
                     Exit Sub
                 End If
@@ -229,13 +227,13 @@ Public Class usrColectas
                 Call Me.cargar_colectas()
             End If
             'Desglosar colecta por despachador
-            If dgcolectas.Rows(columnIndex).Cells("Despachador").Value.ToString <> "TOTAL" And dgcolectas.Columns(RowIndex).Name.ToString <> "FIN_TURNO_1" And dgcolectas.Columns(RowIndex).Name.ToString <> "FIN_TURNO_2" And dgcolectas.Columns(RowIndex).Name.ToString <> "FIN_TURNO_3" And dgcolectas.Columns(RowIndex).Name.ToString <> "FIN_TURNO_4" Then
+            If dgcolectas.Rows(fila).Cells("Despachador").Value.ToString <> "TOTAL" And dgcolectas.Columns(columna).Name.ToString <> "FIN_TURNO_1" And dgcolectas.Columns(columna).Name.ToString <> "FIN_TURNO_2" And dgcolectas.Columns(columna).Name.ToString <> "FIN_TURNO_3" And dgcolectas.Columns(columna).Name.ToString <> "FIN_TURNO_4" Then
                 ' An attendant cell in a regular column opens the attendant breakdown, unless that
                 ' column already has one.
-                Variables.TPV_Desglosecolecta = dgcolectas.Rows(columnIndex).Cells(dgcolectas.Columns(2).Name.ToString).Value.ToString
-                Variables.Despachador_Desglosecolecta = dgcolectas.Rows(columnIndex).Cells(dgcolectas.Columns(1).Name.ToString).Value.ToString
+                Variables.TPV_Desglosecolecta = dgcolectas.Rows(fila).Cells(dgcolectas.Columns(2).Name.ToString).Value.ToString
+                Variables.Despachador_Desglosecolecta = dgcolectas.Rows(fila).Cells(dgcolectas.Columns(1).Name.ToString).Value.ToString
                 Variables.fecha_Desglosecolecta = dtFecha.Value
-                Variables.strHorario_DesgloceColecta = dgcolectas.Columns(RowIndex).Name.ToString
+                Variables.strHorario_DesgloceColecta = dgcolectas.Columns(columna).Name.ToString
                 Variables.strEstacion_Desglosecolecta = CType(cboEstacionesColectas.SelectedValue, String)
                 intexiste = Variables.wsCre.qry_Revision_Denominacion_Colecta(CType(cboEstacionesColectas.SelectedValue, String), CDate(Format(CDate(dtFecha.Value.ToShortDateString()), "yyyy-MM-dd")), Turno, Variables.strHorario_DesgloceColecta, Variables.Monto_Desglosecolecta)
                 If intexiste <> 0 Then
@@ -249,13 +247,13 @@ Public Class usrColectas
             ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
             ' COLECTA DE FIN DE TURNO
             ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-            If dgcolectas.Rows(columnIndex).Cells("Despachador").Value.ToString <> "TOTAL" And (dgcolectas.Columns(RowIndex).Name.ToString = "FIN_TURNO_1" Or dgcolectas.Columns(RowIndex).Name.ToString = "FIN_TURNO_2" Or dgcolectas.Columns(RowIndex).Name.ToString = "FIN_TURNO_3" Or dgcolectas.Columns(RowIndex).Name.ToString = "FIN_TURNO_4") Then
+            If dgcolectas.Rows(fila).Cells("Despachador").Value.ToString <> "TOTAL" And (dgcolectas.Columns(columna).Name.ToString = "FIN_TURNO_1" Or dgcolectas.Columns(columna).Name.ToString = "FIN_TURNO_2" Or dgcolectas.Columns(columna).Name.ToString = "FIN_TURNO_3" Or dgcolectas.Columns(columna).Name.ToString = "FIN_TURNO_4") Then
                 ' FIN_TURNO cells of an attendant row open the end-of-shift capture instead.
                 Variables.suma_colectas = 0
-                Variables.TPV_Desglosecolecta = dgcolectas.Rows(columnIndex).Cells(dgcolectas.Columns(2).Name.ToString).Value.ToString
-                Variables.Despachador_Desglosecolecta = dgcolectas.Rows(columnIndex).Cells(dgcolectas.Columns(1).Name.ToString).Value.ToString
+                Variables.TPV_Desglosecolecta = dgcolectas.Rows(fila).Cells(dgcolectas.Columns(2).Name.ToString).Value.ToString
+                Variables.Despachador_Desglosecolecta = dgcolectas.Rows(fila).Cells(dgcolectas.Columns(1).Name.ToString).Value.ToString
                 Variables.fecha_Desglosecolecta = dtFecha.Value
-                Variables.strHorario_DesgloceColecta = dgcolectas.Columns(RowIndex).Name.ToString
+                Variables.strHorario_DesgloceColecta = dgcolectas.Columns(columna).Name.ToString
                 Variables.strEstacion_Desglosecolecta = CType(cboEstacionesColectas.SelectedValue, String)
                 Variables.turno_Desglosecolecta = CStr(Turno)
                 intexiste = Variables.wsCre.qry_Revision_Denominacion_Colecta(CType(cboEstacionesColectas.SelectedValue, String), CDate(Format(CDate(dtFecha.Value.ToShortDateString()), "yyyy-MM-dd")), Turno, Variables.strHorario_DesgloceColecta, Variables.Monto_Desglosecolecta)
