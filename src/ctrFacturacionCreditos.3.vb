@@ -46,7 +46,7 @@ Partial Public Class ctrFacturacionCreditos
 
             Next
         Catch ex
-            MsgBox("Error al facturar:" & ex.Message.ToString)
+            MsgBox("Error al facturar:" & ex.Message)
         End Try
 
         ' This runs after the Catch, so the marine screen is cleared whether every row was
@@ -422,7 +422,7 @@ Partial Public Class ctrFacturacionCreditos
             DTqrySIO8_Sel_MovtosDetporCte.Clear()
             llena_grid_filial_procesa(tipo)
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -441,7 +441,7 @@ Partial Public Class ctrFacturacionCreditos
             DTqrySIO8_Sel_MovtosDetporCte.Clear()
             llena_grid_tradicional_procesa(tipo_tradicional)
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -460,7 +460,7 @@ Partial Public Class ctrFacturacionCreditos
             DTqrySIO_Marino_Sel_MovtosDet.Clear()
             llena_grid_marino_procesa()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -477,7 +477,7 @@ Partial Public Class ctrFacturacionCreditos
             folios_filiales = wsCre.qrySIO8_App_FacturasFiliales(cboEstacion.SelectedValue, Empresa_Actual.NoEmpresa, Empresa_Actual.NoEstacion, Empresa_Actual.IVA, datCorte.Value, datFechaFactura.Value, CInt(tipo), usuario_session, My.Computer.Name)
             imprimir_folios(folios_filiales)
         Catch ex As Exception
-            MsgBox("Error al facturar:" & ex.Message.ToString)
+            MsgBox("Error al facturar:" & ex.Message)
         End Try
 
         limpiar_filial()
@@ -498,7 +498,7 @@ Partial Public Class ctrFacturacionCreditos
             folios_filiales = wsCre.qrySIO8_App_FacturasTradicional(cboEstacion.SelectedValue, Empresa_Actual.NoEmpresa, Empresa_Actual.NoEstacion, Empresa_Actual.IVA, CInt(txtTradicionalIDCliente.Text), dtTradicionalFechaCorte.Value, dtTradicionalFechaFactura.Value, intDiaFact, usuario_session, My.Computer.Name, "", "", txtTradicionalObservaciones.Text, tipo_tradicional)
             imprimir_folios(folios_filiales)
         Catch ex As Exception
-            MsgBox("Error al facturar:" & ex.Message.ToString)
+            MsgBox("Error al facturar:" & ex.Message)
         End Try
 
         limpiar_tradicional()
@@ -554,7 +554,7 @@ Partial Public Class ctrFacturacionCreditos
             Next
             imprimir_folios(factura)
         Catch ex As Exception
-            MsgBox("Error al facturar:" & ex.Message.ToString)
+            MsgBox("Error al facturar:" & ex.Message)
         End Try
 
         limpiar_otros()
@@ -580,7 +580,7 @@ Partial Public Class ctrFacturacionCreditos
         Try
             MsgBox(wsCre.qrySIO8_MigrarFacturaVales_A_Credito(cboEstacion.SelectedValue, CInt(LBLVCNOFACTURA.Text), LBLVCLETRAFOLIO.Text, txtVCRFC.Text, CInt(txtVCNoCliente.Text), CInt(cboVCSucursal.SelectedValue), CInt(CType(cboVCSucursal.SelectedItem, DataRowView)("intDepto"))))
         Catch ex As Exception
-            MsgBox("Error al facturar:" & ex.Message.ToString)
+            MsgBox("Error al facturar:" & ex.Message)
         End Try
 
         limpiar_valesacredito()

@@ -199,7 +199,7 @@ Partial Public Class ctrFacturacionCreditos
     End Sub
 
     Private Sub Label22_Click(sender As System.Object, e As System.EventArgs) Handles Label22.Click
-        Variables.CatalogoCliente = CInt(0)
+        Variables.CatalogoCliente = 0
         Variables.CatalogoNombrecliente = ""
         Variables.CatalogoTipocliente = 1
         Variables.formulario_origen = "Clientes_Facturacion"
@@ -227,7 +227,7 @@ Partial Public Class ctrFacturacionCreditos
     ''' CatalogoTipocliente is not reset here, so the catalog receives whatever value was last set.
     ''' </summary>
     Private Sub Label34_Click(sender As System.Object, e As System.EventArgs) Handles Label34.Click
-        Variables.CatalogoCliente = CInt(0)
+        Variables.CatalogoCliente = 0
         Variables.CatalogoNombrecliente = ""
         Variables.formulario_origen = "Clientes_Facturacion"
         Variables.NumeroEstacion = cboEstacion.SelectedValue

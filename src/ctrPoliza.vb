@@ -334,7 +334,7 @@ Public Class ctrPoliza
             wsCre.Registro_Enlace_Poliza_V2(CStr(intEstacion), fechaPoliza, CStr(fechaPoliza.Month).PadLeft(2, "0") & TipoPoliza & fechaPoliza.Day, IIf(TipoPoliza = " PI", 1, 2))
             MsgBox("Poliza Capturada Exitosamente!")
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
 
             limpiar()
         End Try

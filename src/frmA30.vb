@@ -85,7 +85,7 @@ Public Class frmA30
             Call limpiar(cboEstaciones.SelectedValue, dtFecha.Text)
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -127,7 +127,7 @@ Public Class frmA30
             wsCre.qrySIO8_VentasA30_APP_Act(cboEstaciones.SelectedValue, dtFecha.Text, 1, txtTelefono.Text, txtPoliza.Text, 0)
             Call limpiar(cboEstaciones.SelectedValue, dtFecha.Text)
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class

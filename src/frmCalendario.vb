@@ -52,7 +52,7 @@ Public Class frmCalendario
             ' side buttons only shows the message.
             Me.Procesando.RunWorkerAsync()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
@@ -65,7 +65,7 @@ Public Class frmCalendario
         Try
             vehiculos = wsCre.Consulta_PolizasCapturadas(estacion, TipoPoliza)
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             ' Progress 99 marks a failed query; ReportProgress works only because
             ' WorkerReportsProgress is set in the designer.
             Me.Procesando.ReportProgress(99)

@@ -76,7 +76,7 @@ Public Class frmCapturaColectaFinTurno
             MsgBox(Variables.wsCre.qrySIO8_Guardar_colecta_FinTurno_V2(0, Variables.strEstacion_Desglosecolecta, CDate(Variables.fecha_Desglosecolecta.ToShortDateString), CInt(Variables.turno_Desglosecolecta), Variables.folios_liquidacioncolecta, Variables.Despachador_Desglosecolecta, CDec(txtMonto.Text), 1, Variables.maquina, "", CInt(Variables.TPV_Desglosecolecta), monto_corte, Variables.suma_colectas, CInt(Variables.turno_Desglosecolecta)))
             Me.Close()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class

@@ -96,7 +96,7 @@ Public Class frmColecta_Despachador
         'por cada renglon del gridview 
         For Each row As DataGridViewRow In dgColectas.Rows
             'si el valor de la celda ACTIVO es igual a "0"
-            If CDec(row.Cells("ACTIVO").Value) = CDec("0") Then
+            If CDec(row.Cells("ACTIVO").Value) = 0 Then
                 row.DefaultCellStyle.BackColor = Color.LightYellow
             Else
                 row.DefaultCellStyle.BackColor = Color.White

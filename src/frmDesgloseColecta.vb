@@ -155,7 +155,7 @@ Public Class frmDesgloseColecta
         Catch ex As Exception
             ' Any failure shows its message and closes the form. Detail rows sent before the
             ' failure are not retried.
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             Me.Close()
         End Try
 

@@ -125,7 +125,7 @@ Public Class frmExtractor
             Next
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             conerror = 1
         End Try
     End Sub

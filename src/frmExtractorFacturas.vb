@@ -184,7 +184,7 @@ Public Class frmExtractorFacturas
 
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
             conerror = 1
         End Try
 

@@ -478,7 +478,7 @@ Partial Public Class frmFacturasE
             If PermisoFacturacionCreditos Then MenuD.AgregarBoton(btnFacCreditos)
 
         Catch ex As Exception
-            MsgBox(ex.Message.ToString())
+            MsgBox(ex.Message)
         End Try
     End Sub
 

@@ -145,7 +145,7 @@ Public Class usrColectas
             ' click handler relies on.
             Me.recorrer_grid()
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -189,7 +189,7 @@ Public Class usrColectas
         Variables.Existe_Denominacion = False
 
         Try
-            If dgcolectas.Columns(columna).Name.ToString = "TOTAL" Then
+            If dgcolectas.Columns(columna).Name = "TOTAL" Then
                 Exit Sub
             End If
             ' Columns 0 to 2 open nothing.
@@ -200,10 +200,10 @@ Public Class usrColectas
             ' A cell in the TOTAL row opens the amount breakdown for that column. A zero amount
             ' opens nothing.
             If dgcolectas.Rows(fila).Cells("Despachador").Value.ToString = "TOTAL" Then
-                Variables.strHorario_DesgloceColecta = dgcolectas.Columns(columna).Name.ToString
+                Variables.strHorario_DesgloceColecta = dgcolectas.Columns(columna).Name
                 Variables.fecha_Desglosecolecta = dtFecha.Value
                 Variables.strEstacion_Desglosecolecta = CType(cboEstacionesColectas.SelectedValue, String)
-                Variables.Monto_Desglosecolecta = CDec(dgcolectas.Rows(fila).Cells(dgcolectas.Columns(columna).Name.ToString).Value.ToString)
+                Variables.Monto_Desglosecolecta = CDec(dgcolectas.Rows(fila).Cells(dgcolectas.Columns(columna).Name).Value.ToString)
                 If Variables.Monto_Desglosecolecta = 0 Then
                     Exit Sub
                 End If
@@ -227,13 +227,13 @@ Public Class usrColectas
                 Call Me.cargar_colectas()
             End If
             'Desglosar colecta por despachador
-            If dgcolectas.Rows(fila).Cells("Despachador").Value.ToString <> "TOTAL" And dgcolectas.Columns(columna).Name.ToString <> "FIN_TURNO_1" And dgcolectas.Columns(columna).Name.ToString <> "FIN_TURNO_2" And dgcolectas.Columns(columna).Name.ToString <> "FIN_TURNO_3" And dgcolectas.Columns(columna).Name.ToString <> "FIN_TURNO_4" Then
+            If dgcolectas.Rows(fila).Cells("Despachador").Value.ToString <> "TOTAL" And dgcolectas.Columns(columna).Name <> "FIN_TURNO_1" And dgcolectas.Columns(columna).Name <> "FIN_TURNO_2" And dgcolectas.Columns(columna).Name <> "FIN_TURNO_3" And dgcolectas.Columns(columna).Name <> "FIN_TURNO_4" Then
                 ' An attendant cell in a regular column opens the attendant breakdown, unless that
                 ' column already has one.
-                Variables.TPV_Desglosecolecta = dgcolectas.Rows(fila).Cells(dgcolectas.Columns(2).Name.ToString).Value.ToString
-                Variables.Despachador_Desglosecolecta = dgcolectas.Rows(fila).Cells(dgcolectas.Columns(1).Name.ToString).Value.ToString
+                Variables.TPV_Desglosecolecta = dgcolectas.Rows(fila).Cells(dgcolectas.Columns(2).Name).Value.ToString
+                Variables.Despachador_Desglosecolecta = dgcolectas.Rows(fila).Cells(dgcolectas.Columns(1).Name).Value.ToString
                 Variables.fecha_Desglosecolecta = dtFecha.Value
-                Variables.strHorario_DesgloceColecta = dgcolectas.Columns(columna).Name.ToString
+                Variables.strHorario_DesgloceColecta = dgcolectas.Columns(columna).Name
                 Variables.strEstacion_Desglosecolecta = CType(cboEstacionesColectas.SelectedValue, String)
                 intexiste = Variables.wsCre.qry_Revision_Denominacion_Colecta(CType(cboEstacionesColectas.SelectedValue, String), CDate(Format(CDate(dtFecha.Value.ToShortDateString()), "yyyy-MM-dd")), Turno, Variables.strHorario_DesgloceColecta, Variables.Monto_Desglosecolecta)
                 If intexiste <> 0 Then
@@ -247,13 +247,13 @@ Public Class usrColectas
             ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
             ' COLECTA DE FIN DE TURNO
             ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-            If dgcolectas.Rows(fila).Cells("Despachador").Value.ToString <> "TOTAL" And (dgcolectas.Columns(columna).Name.ToString = "FIN_TURNO_1" Or dgcolectas.Columns(columna).Name.ToString = "FIN_TURNO_2" Or dgcolectas.Columns(columna).Name.ToString = "FIN_TURNO_3" Or dgcolectas.Columns(columna).Name.ToString = "FIN_TURNO_4") Then
+            If dgcolectas.Rows(fila).Cells("Despachador").Value.ToString <> "TOTAL" And (dgcolectas.Columns(columna).Name = "FIN_TURNO_1" Or dgcolectas.Columns(columna).Name = "FIN_TURNO_2" Or dgcolectas.Columns(columna).Name = "FIN_TURNO_3" Or dgcolectas.Columns(columna).Name = "FIN_TURNO_4") Then
                 ' FIN_TURNO cells of an attendant row open the end-of-shift capture instead.
                 Variables.suma_colectas = 0
-                Variables.TPV_Desglosecolecta = dgcolectas.Rows(fila).Cells(dgcolectas.Columns(2).Name.ToString).Value.ToString
-                Variables.Despachador_Desglosecolecta = dgcolectas.Rows(fila).Cells(dgcolectas.Columns(1).Name.ToString).Value.ToString
+                Variables.TPV_Desglosecolecta = dgcolectas.Rows(fila).Cells(dgcolectas.Columns(2).Name).Value.ToString
+                Variables.Despachador_Desglosecolecta = dgcolectas.Rows(fila).Cells(dgcolectas.Columns(1).Name).Value.ToString
                 Variables.fecha_Desglosecolecta = dtFecha.Value
-                Variables.strHorario_DesgloceColecta = dgcolectas.Columns(columna).Name.ToString
+                Variables.strHorario_DesgloceColecta = dgcolectas.Columns(columna).Name
                 Variables.strEstacion_Desglosecolecta = CType(cboEstacionesColectas.SelectedValue, String)
                 Variables.turno_Desglosecolecta = CStr(Turno)
                 intexiste = Variables.wsCre.qry_Revision_Denominacion_Colecta(CType(cboEstacionesColectas.SelectedValue, String), CDate(Format(CDate(dtFecha.Value.ToShortDateString()), "yyyy-MM-dd")), Turno, Variables.strHorario_DesgloceColecta, Variables.Monto_Desglosecolecta)
@@ -402,7 +402,7 @@ Public Class usrColectas
                 intFolio = intFolio + 1
             Next
         Catch ex As Exception
-            MsgBox(ex.Message.ToString)
+            MsgBox(ex.Message)
         End Try
 
     End Sub
