@@ -229,9 +229,8 @@ Public Class usrCapturaVales
                     ListaVales.Add(New ValesLeidos() With {.Vale = txtNoVale.Text, .Estatus = 0})
                     Dim ctrIngresado As New ctrVale(txtNoVale.Text)
                     ctrIngresado.Estatus = ctrVale.EstatusControl.Pendiente
-                    Dim ctrV As ctrVale = ctrIngresado
-                    FlowLayoutPanel1.Controls.Add(ctrV)
-                    FlowLayoutPanel1.ScrollControlIntoView(ctrV)
+                    FlowLayoutPanel1.Controls.Add(ctrIngresado)
+                    FlowLayoutPanel1.ScrollControlIntoView(ctrIngresado)
                 End If
             Else
                 RaiseEvent Mensaje("Cantidad de Digitos del Vale Incorrecto")
