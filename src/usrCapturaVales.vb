@@ -226,7 +226,7 @@ Public Class usrCapturaVales
                 ' A voucher already in ListaVales is not added again, but IniciaValidacion below
                 ' still runs for it.
                 If Not ListaVales.Exists(Function(v) v.Vale = txtNoVale.Text) Then
-                    ListaVales.Add(New ValesLeidos() With {.Vale = txtNoVale.Text, .Estatus = 0})
+                    ListaVales.Add(New ValesLeidos() With {.Vale = txtNoVale.Text, .Estatus = ctrVale.EstatusControl.Pendiente})
                     Dim ctrIngresado As New ctrVale(txtNoVale.Text)
                     ctrIngresado.Estatus = ctrVale.EstatusControl.Pendiente
                     FlowLayoutPanel1.Controls.Add(ctrIngresado)
@@ -280,8 +280,8 @@ Public Class usrCapturaVales
         For Each ctr As ctrVale In FlowLayoutPanel1.Controls
             If ctr.Vale = ValeValidando.Vale Then
                 ctr.Estatus = ValeValidando.Estatus
-                ' Only status 2 adds the voucher's value and count to the totals.
-                If ValeValidando.Estatus = 2 Then
+                ' Only Correcto adds the voucher's value and count to the totals.
+                If ValeValidando.Estatus = ctrVale.EstatusControl.Correcto Then
                     monto_vales += ctr.Valor
                     numero_vales += 1
                 End If
@@ -317,7 +317,7 @@ Public Class usrCapturaVales
         For Each ctr As ctrVale In FlowLayoutPanel1.Controls
             If ctr.Vale = ValeValidando.Vale Then
                 ctr.Estatus = ValeValidando.Estatus
-                If ValeValidando.Estatus = 2 Then
+                If ValeValidando.Estatus = ctrVale.EstatusControl.Correcto Then
                     monto_vales += ctr.Valor
                     numero_vales += 1
                 End If
