@@ -76,7 +76,7 @@ Public Class frmReporteListadoDeTransaccionesUG
     ''' <summary>
     ''' This handler sees Esc from any child control because KeyPreview is on.
     ''' </summary>
-    Private Sub frmReporteListadoTransaccionesUG(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyClass.KeyDown
+    Private Sub frmReporteListadoDeTransaccionesUG_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyClass.KeyDown
         If e.KeyCode = Keys.Escape Then
             Me.Close()
             Me.Dispose()

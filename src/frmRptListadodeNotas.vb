@@ -170,9 +170,9 @@ Public Class frmRptListadodeNotas
     End Sub
 
     ''' <summary>
-    ''' This handles Click, not TextChanged, so setting Text here does not re-enter the handler.
+    ''' This handles Click, so setting Text here does not re-enter the handler.
     ''' </summary>
-    Private Sub txtIDCliente_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtIDCliente.Click
+    Private Sub txtIDCliente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtIDCliente.Click
         CatalogoCliente = 0
         CatalogoNombrecliente = ""
         txtCliente.Text = "TODOS"
