@@ -230,8 +230,10 @@ Public Class EnviosTests
         Dim carpeta As String = Path.Combine(Path.GetTempPath(), "EnviosTests" & Guid.NewGuid.ToString("N"))
         Directory.CreateDirectory(carpeta)
         Environment.CurrentDirectory = carpeta
+        Dim extractor As DalmeVel.frmExtractorFacturas = Nothing
         Try
             Extraer(Sub(d)
+                        extractor = d
                         d.txtRFC.Text = "XYZ010101AB1"
                         d.dtFechainicial.Value = New Date(2024, 3, 4)
                         d.dtFechaFinal.Value = New Date(2024, 3, 5)
@@ -239,6 +241,9 @@ Public Class EnviosTests
                         d.btnExtraer.PerformClick()
                     End Sub)
             Assert.Equal({"Fin de CFD!", "Archivos creados"}, Entorno.Mensajes)
+            ' 2 CFD (K-10, K-11), then 1 CFDI (F-500) and 2 SIO8 (A-101, A-103): the last phase ends at 3 of 3.
+            Assert.Equal("Procesadas 3 de WS(2): 3", extractor.lblMensaje.Text)
+            Assert.Equal({3, 3}, {extractor.ProgressBar1.Value, extractor.ProgressBar1.Maximum})
             Const Konesh As String = "C:\GalnodorSystem\Temporales\XEE010101EE5\KONESH\"
             Const Sio8 As String = "C:\GalnodorSystem\Temporales\XEE010101EE5\SIO8\"
             Assert.StartsWith("<Comprobante version=""2.2"" serie=""K"" folio=""10""", File.ReadAllText(Konesh & "XML\ XEE010101EE5-K-10.xml"))
@@ -289,36 +294,6 @@ Public Class EnviosTests
                     End Try
                 End Sub)
         Assert.Equal({"Los folios deben ser numericos"}, Entorno.Mensajes)
-    End Sub
-
-    <Fact>
-    Public Sub Extractor_ProgresoCuentaSoloLasFacturasDeCadaFase()
-        Dim anterior As String = Environment.CurrentDirectory
-        Dim carpeta As String = Path.Combine(Path.GetTempPath(), "EnviosTests" & Guid.NewGuid.ToString("N"))
-        Directory.CreateDirectory(carpeta)
-        Environment.CurrentDirectory = carpeta
-        Dim extractor As DalmeVel.frmExtractorFacturas = Nothing
-        Try
-            Extraer(Sub(d)
-                        extractor = d
-                        d.txtRFC.Text = "XYZ010101AB1"
-                        d.dtFechainicial.Value = New Date(2024, 3, 4)
-                        d.dtFechaFinal.Value = New Date(2024, 3, 5)
-                        d.cboRFCEmisor.SelectedItem = "XEE010101EE5"
-                        d.btnExtraer.PerformClick()
-                    End Sub)
-            ' 2 CFD (K-10, K-11), then 1 CFDI (F-500) and 2 SIO8 (A-101, A-103): the last phase ends at 3 of 3.
-            Assert.Equal({"Fin de CFD!", "Archivos creados"}, Entorno.Mensajes)
-            Assert.Equal("Procesadas 3 de WS(2): 3", extractor.lblMensaje.Text)
-            Assert.Equal({3, 3}, {extractor.ProgressBar1.Value, extractor.ProgressBar1.Maximum})
-        Finally
-            Environment.CurrentDirectory = anterior
-            Try
-                Directory.Delete(carpeta, True)
-            Catch ex As IOException
-                ' Under MONO_IOMAP=all (mono 6) a folder made with a backslash path can't be emptied.
-            End Try
-        End Try
     End Sub
 
 End Class
