@@ -224,7 +224,8 @@ Partial Public Class frmFacturasE
                 ' updated counts.
                 BackgroundWorker4.ReportProgress(20)
                 If f.Cells("Estatus").Value = "Emitida" Then
-                    If ImprimirDirectoCredito() = 0 Then
+                    ' The viewer is a window, so it is made and started on the form's own thread.
+                    If CInt(Me.Invoke(New Func(Of Integer)(AddressOf ImprimirDirectoCredito))) = 0 Then
                         correctas += 1
                     Else
                         Errores += 1

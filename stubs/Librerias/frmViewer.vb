@@ -45,12 +45,6 @@ Namespace RG.Reports
         End Sub
 
         Public Sub Iniciar(Optional ByVal pagina As Papel = Nothing)
-            ' Called from a worker thread (the program prints in a BackgroundWorker), the window is
-            ' opened on the thread of the program's windows, which runs the message loop.
-            If Application.OpenForms.Count > 0 AndAlso Application.OpenForms(0).InvokeRequired Then
-                Application.OpenForms(0).Invoke(New Action(Sub() Iniciar(pagina)))
-                Return
-            End If
             ' The path may use either separator (the program writes Windows paths).
             Dim nombre As String = If(PathReporte, "")
             Dim i As Integer = nombre.LastIndexOfAny(New Char() {"\"c, "/"c})

@@ -157,6 +157,8 @@ Public Class EnviosTests
             Assert.Equal({3, 3, 2, 1}, {popup.Totales, popup.Procesadas, popup.Correctas, popup.Errores})
             Dim visores = Application.OpenForms.OfType(Of RG.Reports.frmViewer)().ToArray()
             Try
+                ' Each viewer is a window of the thread that runs the program's windows (the test's).
+                Assert.All(visores, Sub(v) Assert.False(v.InvokeRequired))
                 Assert.Equal({"rptFacturaCFDICredito.rdlc 101 101", "rptFactura.rdlc 102"},
                              visores.Select(Function(v) Path.GetFileName(v.PathReporte.Replace("\", "/")) & " " & String.Join(" ", v.Datos.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("NoFactura"))))).ToArray())
                 Assert.Equal({"MAGNA", "PREMIUM"}, visores(0).Datos.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("DetDescripcion"))).ToArray())
