@@ -226,9 +226,12 @@ Public Class frmReporteListadoDeTransaccionesUG
     Private Sub Label3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label3.Click
         If cboEstacion.Enabled = False Then
             cboEstacion.Enabled = True
+            cboEstacion.DataBindings("SelectedValue").DataSourceUpdateMode = DataSourceUpdateMode.OnValidation
             Param.NoEstacion = cboEstacion.SelectedValue
         Else
             cboEstacion.Enabled = False
+            ' Under mono the disabled list can keep the focus; leaving it later must not write its station.
+            cboEstacion.DataBindings("SelectedValue").DataSourceUpdateMode = DataSourceUpdateMode.Never
             Param.NoEstacion = 0
         End If
     End Sub

@@ -330,6 +330,28 @@ Public Class ReportesTests
     End Sub
 
     <Fact>
+    Public Sub TransaccionesUG_FiltroDeEstacionApagadoConLaListaEnfocada_TodasLasEstaciones()
+        Dim f = PaginaReportes()
+        Try
+            EnDialogo(Of frmReporteListadoDeTransaccionesUG)(f.UsrReportes1.btnListadodeTransacciones,
+                Sub(d)
+                    Periodo(d.dtFechaInicial, d.dtFechaFinal, #3/1/2024#, #3/31/2024#)
+                    ' A station picked in the list, the filter turned off, then Generar clicked (it
+                    ' takes the focus): the report holds every station.
+                    d.Activate()
+                    d.cboEstacion.Focus()
+                    d.cboEstacion.SelectedValue = "578"
+                    Clic(d.Label3)
+                    Entorno.Boton(d, "Generar").Focus()
+                    Assert.Equal({"1001", "1003", "1002", "2001", "1004"}, Columna(Reporte(d), "NoTransacc"))
+                End Sub)
+            Assert.Empty(Entorno.Mensajes)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TransaccionesUG_ClienteOVehiculoInexistentes_Avisan()
         Dim f = PaginaReportes()
         Try
