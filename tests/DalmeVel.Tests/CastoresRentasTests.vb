@@ -258,6 +258,8 @@ Public Class CastoresRentasTests
             Assert.Equal("INMOBILIARIA RENTAS DEL CENTRO SA DE CV", f.CtrDatos1.txtNombreFiscal.Text)
             Assert.Equal(1, f.CtrDatos1.flpDirecciones.Controls.Count)
             With f.dgrentas.Rows(0)
+                ' The new line's date is now, with the hour of the 24-hour clock.
+                Assert.InRange(Date.ParseExact(CStr(.Cells("colFecha_Rentas").Value), "yyyy-MM-dd HH:mm:ss", Nothing), Now.AddMinutes(-2), Now)
                 Assert.Equal("Servicio", .Cells("colUnidad_Rentas").Value)
                 Assert.Equal(10000D, Math.Round(CDec(.Cells("colSubtotal_Rentas").Value), 2))
                 Assert.Equal(1600D, Math.Round(CDec(.Cells("colMontoIVA_Rentas").Value), 2))
