@@ -52,9 +52,18 @@ Public Class frmReporteListadoDeTransaccionesUG
 
         txtNoCliente.DataBindings.Add("Text", Param, "NoCliente")
         txtNoVehiculo.DataBindings.Add("Text", Param, "NoVehiculo")
+        AddHandler txtNoCliente.DataBindings("Text").Parse, AddressOf Numero_Parse
+        AddHandler txtNoVehiculo.DataBindings("Text").Parse, AddressOf Numero_Parse
         'Esta estacion es para el cliente.
-        cboEstacion.DataBindings.Add("SelectedValue", Param, "NoEstacion")
+        cboEstacion.DataBindings.Add("SelectedValue", Param, "NoEstacion").DataSourceNullValue = 0
 
+    End Sub
+
+    ''' <summary>
+    ''' An emptied number box means all (0), as Validar reads it.
+    ''' </summary>
+    Private Sub Numero_Parse(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If CStr(e.Value) = "" Then e.Value = 0
     End Sub
 
     Private Sub CtrBarraMenusDinamico1_ClickBoton(ByVal Nombre As String) Handles BarraMenu.ClickBoton

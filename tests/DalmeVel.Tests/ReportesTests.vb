@@ -373,6 +373,71 @@ Public Class ReportesTests
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Opened and closed without choosing a station: the dialog closes (under mono a refused Close
+    ''' followed by the X's Dispose leaves the main window disabled).
+    ''' </summary>
+    <Fact>
+    Public Sub TransaccionesUG_CerrarSinEstacion_SeCierra()
+        Dim f = PaginaReportes()
+        Try
+            Dim cerrado As Boolean = False
+            Entorno.AlAbrir(Of frmReporteListadoDeTransaccionesUG)(
+                Sub(d) d.BeginInvoke(New MethodInvoker(
+                    Sub()
+                        d.Close()
+                        cerrado = Not d.Visible
+                        If Not cerrado Then d.Dispose()
+                    End Sub)))
+            f.UsrReportes1.btnListadodeTransacciones.PerformClick()
+            Application.DoEvents()
+            Assert.True(cerrado)
+            Assert.True(f.Enabled)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' After a client's report the client box is emptied: it can be left, the report takes every
+    ''' client and the dialog closes.
+    ''' </summary>
+    <Fact>
+    Public Sub TransaccionesUG_ClienteBorrado_TodosLosClientesYSeCierra()
+        Dim f = PaginaReportes()
+        Try
+            Dim cerrado As Boolean = False
+            Dim fallo As Exception = Nothing
+            Entorno.AlAbrir(Of frmReporteListadoDeTransaccionesUG)(
+                Sub(d) d.BeginInvoke(New MethodInvoker(
+                    Sub()
+                        Try
+                            Periodo(d.dtFechaInicial, d.dtFechaFinal, #3/1/2024#, #3/31/2024#)
+                            d.txtNoCliente.Text = "101"
+                            Tecla(d.txtNoCliente, Keys.Enter)
+                            d.ValidateChildren()
+                            Assert.Equal(3, Reporte(d).Datos.Rows.Count)
+                            d.txtNoCliente.Text = ""
+                            Assert.True(d.ValidateChildren())
+                            Assert.Equal(5, Reporte(d).Datos.Rows.Count)
+                            Assert.Equal("Todos", d.txtNombreCliente.Text)
+                        Catch ex As Exception
+                            fallo = ex
+                        Finally
+                            d.Close()
+                            cerrado = Not d.Visible
+                            If Not cerrado Then d.Dispose()
+                        End Try
+                    End Sub)))
+            f.UsrReportes1.btnListadodeTransacciones.PerformClick()
+            Application.DoEvents()
+            If fallo IsNot Nothing Then ExceptionDispatchInfo.Capture(fallo).Throw()
+            Assert.True(cerrado)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub ComisionDeVales_ClientePorRFCOBusquedaF8()
         Dim f = PaginaReportes()
