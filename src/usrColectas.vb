@@ -378,6 +378,9 @@ Public Class usrColectas
         ' The server name is matched on a copy, so the collections below are saved under the
         ' station's own code.
         Dim strEstacionServidor As String = Variables.strEstacion_Desglosecolecta
+        Me.Ip = ""
+        Me.Contrasena = ""
+        Me.UserName = ""
 
         For Each objFilas As DalmeVel.wsSD.Servidor In Nombre_Servidores
             If strEstacionServidor = "410" Or strEstacionServidor = "577" Then

@@ -391,6 +391,19 @@ Public Class ColectasTests
         End Try
     End Sub
 
+    ''' <summary>578 listed, then 640 (no station server) chosen: Obtener Despachadores saves none of 578's missing attendants under 640.</summary>
+    <Fact>
+    Public Sub ObtenerDespachadores_EstacionSinServidorTrasOtra_NoGuardaFaltantes()
+        Dim f = Abrir("TURNO 1")
+        Try
+            f.UsrColectas1.cboEstacionesColectas.SelectedValue = "640"
+            f.UsrColectas1.btnDespachadores.PerformClick()
+            Assert.Empty(Tabla("Colectas", "strDespachador = 'ROSA MENDEZ'"))
+        Finally
+            Cerrar(f)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub HojaDeTraslado_GuardaRemisionYDosHojas()
         Dim f = Abrir("TURNO 1")
